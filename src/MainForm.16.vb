@@ -18,7 +18,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ToolStripContainer2_ContentPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripContainer2.Load
+    Private Sub ToolStripContainer2_ContentPanel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripContainer2.ContentPanel.Load
 
     End Sub
 

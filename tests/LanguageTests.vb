@@ -1,0 +1,19 @@
+Public Class LanguageTests
+    Inherits FormDriver
+
+    <Fact>
+    Public Sub EspanolChangesCaptionsAndEnglishBringsThemBack()
+        Form.TabControl1.SelectedIndex = 1
+        Application.DoEvents()
+        Form.rbLanguageTALDEVAN.PerformClick()
+        Application.DoEvents()
+        Assert.True(Form.lblCvTALDEVANInstructions.Visible)
+        Assert.False(Form.lblCvEngInstructions.Visible)
+        Assert.Equal("Lengua", Form.lblLanguageFrame.Text)
+
+        Form.rbLanguageENG.PerformClick()
+        Application.DoEvents()
+        Assert.True(Form.lblCvEngInstructions.Visible)
+        Assert.Equal("Language", Form.lblLanguageFrame.Text)
+    End Sub
+End Class
