@@ -205,8 +205,7 @@ Partial Public Class MainForm
                 End If
             End If
 
-            ' This label text differs from the English "Cv Value" in wording as well as unit.
-            Me.lblCvKv.Text = "Valor de Kv"
+            Me.lblCvKv.Text = IIf(rbLanguageENG.Checked = True, "Kv Value", "Valor de Kv")
             '------------------------------------------------------------------------------------
             'PIPE LOSS
             Me.lblKnownFlowUnit.Text = "m^3/h"
@@ -470,10 +469,10 @@ Partial Public Class MainForm
 
         If IsNumeric(ConvertedValue) Then
             If ConvertTo Then
-                ' Example: 10 Cv * 1.156 = 11.56 Kv; dividing 11.56 by 1.156 gives back 10.
-                ConvertCv_Kv = ConvertedValue * 1.156
-            Else
+                ' Example: 10 Cv / 1.156 = 8.65 Kv; multiplying 8.65 by 1.156 gives back 10.
                 ConvertCv_Kv = ConvertedValue / 1.156
+            Else
+                ConvertCv_Kv = ConvertedValue * 1.156
             End If
             If FormatReturn Then
                 ' Same "#0.00" pattern as the temperature conversion: two decimals and no group

@@ -143,11 +143,19 @@ Partial Public Class MainForm
         If gCVHeadMode = "HEAD" Then
             KNHeadValue = Val(Replace(txtCVKNHead.Text, ",", ""))    'pass in with meters metric or feet english for head
             UNHeadValue = Val(Replace(txtCVUNHead.Text, ",", ""))    'pass in with meters metric or feet english for head
+            If rbMetricUnits.Checked = True Then
+                UNHeadValue = ConvertFeet_Meters(UNHeadValue, False, False)
+                KNHeadValue = ConvertFeet_Meters(KNHeadValue, False, False)
+            End If
             KNHeadPassInValue = ConvertFeet_PSI(KNHeadValue, True, False)
             UNHeadPassInValue = ConvertFeet_PSI(UNHeadValue, True, False)
         Else
             KNHeadPassInValue = Val(Replace(txtCVKNHead.Text, ",", ""))      'pass in as bar press metric or PSI press for english 
             UNHeadPassInValue = Val(Replace(txtCVUNHead.Text, ",", ""))     'pass in as bar press metric or PSI press for english 
+            If rbMetricUnits.Checked = True Then
+                KNHeadPassInValue = ConvertPSI_Bar(KNHeadPassInValue, False, False)
+                UNHeadPassInValue = ConvertPSI_Bar(UNHeadPassInValue, False, False)
+            End If
             KNHeadValue = ConvertFeet_PSI(KNHeadPassInValue, False, False)
             UNHeadValue = ConvertFeet_PSI(UNHeadPassInValue, False, False)
         End If
@@ -158,8 +166,6 @@ Partial Public Class MainForm
             CvValue = ConvertCv_Kv(CvValue, False, False)
             UNFlowValue = ConvertGPM_CMH(UNFlowValue, False, False)
             KNFlowValue = ConvertGPM_CMH(KNFlowValue, False, False)
-            UNHeadValue = ConvertFeet_Meters(UNHeadValue, False, False)
-            KNHeadValue = ConvertFeet_Meters(KNHeadValue, False, False)
         End If
 
 
@@ -201,7 +207,7 @@ Partial Public Class MainForm
                 If gCVHeadMode = "HEAD" Then
                     txtCVKNHead.Text = ConvertFeet_Meters(KNHeadValue, True, True)
                 Else
-                    txtCVKNHead.Text = ConvertMeters_Bar(KNHeadPassInValue, True, True)
+                    txtCVKNHead.Text = ConvertPSI_Bar(KNHeadPassInValue, True, True)
                 End If
             Else
                 If gCVHeadMode = "HEAD" Then
@@ -358,6 +364,15 @@ Partial Public Class MainForm
                 MsgBox("Use numeros")
             End If
         Else
+            If Val(txtCVKNHead.Text) > 0 Then
+                If Val(txtCVCv.Text) > 0 And Val(txtCVKNFlow.Text) > 0 Then
+                    If Not (gCVLockUnknowns) Then
+                        ResetCvUnknowns(-1)
+                    End If
+                End If
+            Else
+                ResetCvUnknowns(0)
+            End If
             RunCvCalc()
         End If
     End Sub
