@@ -839,9 +839,9 @@ Partial Public Class MainForm
                 End If
             End If
         ElseIf cboxPipeMaterial.SelectedIndex = 2 Then 'PVC Pipe
-            ' Material position 2 is PVC. Size position 17 is 16 in or 400 mm, the last size
+            ' Material position 2 is PVC. Size position 15 is 16 in or 400 mm, the last size
             ' allowed without a warning.
-            If cboxPipeSize.SelectedIndex > 17 Then
+            If cboxPipeSize.SelectedIndex > 15 Then
                 If gUnits = "METRIC" Then
                     If rbLanguageENG.Checked = True Then
                         MsgBox("Program only goes up to 400mm for PVC Pipe", MsgBoxStyle.Exclamation)

@@ -17,7 +17,7 @@ Partial Public Class MainForm
             gFlowRate = Val(Replace(txtPipeFlow.Text, ",", ""))
             ' gFlowRate is kept in English units. A metric entry is converted on the way in, and
             ' TabPage2_Enter converts it back for display.
-            If gUnits = "METRIC" Then gFlowRate = ConvertGPM_CMH(gFlowRate, False, False)
+            If rbMetricUnits.Checked = True Then gFlowRate = ConvertGPM_CMH(gFlowRate, False, False)
             UpdateVelocity()
             UpdateLoss()
 
@@ -206,12 +206,12 @@ Partial Public Class MainForm
                 txtPipeLoss.Text = Format(hf, "#0.00")
                 gFriction = hf
             Else
+                Call HidePipeBoxes()
                 If rbLanguageENG.Checked = True Then
                     txtPipeLoss.Text = "Out of Range"
                 Else
                     txtPipeLoss.Text = "Fuera de rango"
                 End If
-                Call HidePipeBoxes()
             End If
         Else
             HidePipeBoxes()
@@ -223,7 +223,7 @@ Partial Public Class MainForm
 
         txtPipeRelativeRoughness.Text = ""
         txtPipeFlowType.Text = ""
-        txtPipeFlowType.Text = ""
+        txtPipeFrictionFactor.Text = ""
         txtReynoldsNumber.Text = ""
         txtPipeLoss.Text = ""
         txtPipeVelocity.Text = ""
@@ -283,7 +283,7 @@ Partial Public Class MainForm
             If Val(txtPipeLength.Text) > 0 Then
                 L = Val(Replace(txtPipeLength.Text, ",", ""))
                 gPipeTEL = L
-                If gUnits = "METRIC" Then gPipeTEL = ConvertFeet_Meters(gPipeTEL, True, False)
+                If gUnits = "METRIC" Then gPipeTEL = ConvertFeet_Meters(gPipeTEL, False, False)
 
 
                 If Val(txtPipePumpEff.Text) > 0 Then
@@ -319,12 +319,11 @@ Partial Public Class MainForm
                             ' Range" or an empty box gives Val 0, so the cost is left blank.
                             If Val(txtPipeLoss.Text) > 0 Then
                                 mU = Val(Replace(txtPipeLoss.Text, ",", ""))
-                                If gUnits = "METRIC" Then mU = ConvertFeet_Meters(mU, True, False)
                                 'get friction for 100ft or 30.5 meters
                                 over100 = gPipeTEL * (mU / 100)
 
                                 ' Water horsepower is Q(gpm)*H(ft)*SG/(3960*efficiency). That is
-                                ' why metric length and loss go through ConvertFeet_Meters first.
+                                ' why the metric length goes through ConvertFeet_Meters first.
                                 ' Example: 100 gpm, 2 ft per 100 ft, 500 ft, SG 1, 70% gives
                                 ' over100 10 ft and HP 1000/2772, about 0.361.
                                 HP = (gFlowRate * over100 * gSpecificGravity) / (nU * 3960)
@@ -348,9 +347,9 @@ Partial Public Class MainForm
                     End If
                 End If
             End If
-
-            txtPipeCost.Text = ""
         End If
+
+        txtPipeCost.Text = ""
 
     End Sub
 

@@ -91,7 +91,7 @@ Partial Public Class MainForm
         lblCVConvUnCFM.Text = IIf(rbLanguageENG.Checked = True, "Cubic Feet/Min", "Pies Cubicos/Min.")
 
         lblPipeConvFeetSec.Text = IIf(rbLanguageENG.Checked = True, "Feet/Sec", "Pies/Seg")
-        lblPipeConvMetersSec.Text = IIf(rbLanguageENG.Checked = True, "Meters/100 Meters", "Metros/100 Metros")
+        lblPipeConvMetersSec.Text = IIf(rbLanguageENG.Checked = True, "Meters/Sec", "Metros/Seg")
         lblPipeConvCFM.Text = IIf(rbLanguageENG.Checked = True, "Cubic Feet/Min", "Pies Cubicos/Min.")
         lblPipeConvCMH.Text = IIf(rbLanguageENG.Checked = True, "Cubic Meters/Hr", "Metros Cubicos/Hora")
 

@@ -25,6 +25,30 @@ Public MustInherit Class FormDriver
         Return Val(Replace(box.Text, ",", ""))
     End Function
 
+    ''' <summary>
+    ''' Runs the action and, as a user does, presses OK on each dialog it opens; returns the texts
+    ''' of the message boxes seen.
+    ''' </summary>
+    Protected Function PressingOK(action As Action) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Form).ToList()
+                    Dim ok = dialog.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK")
+                    If ok Is Nothing Then Continue For
+                    Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    seen.Add(If(message Is Nothing, dialog.Text, CStr(message.GetValue(dialog))))
+                    ok.PerformClick()
+                Next
+            End Sub
+        timer.Start()
+        action()
+        Application.DoEvents()
+        timer.Dispose()
+        Return seen
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Form.Close()
         Form.Dispose()
