@@ -168,7 +168,7 @@ Partial Public Class MainForm
         gEGValues(8, 4) = 0.60203177
         gEGValues(8, 5) = 0.00000000139
         gEGValues(8, 6) = -0.0000196
-        gEGValues(8, 7) = -0.001960598
+        gEGValues(8, 7) = -0.01960598
         gEGValues(8, 8) = 69.8
         gEGValues(8, 9) = 0.0000000000156
         gEGValues(8, 10) = -0.0000000083
@@ -396,10 +396,10 @@ Partial Public Class MainForm
         ' This writes straight into the globals. The interpolation below reads them as the
         ' lower-index point, so this call must come first.
         CalcEthGlyViscosity(tmpindex, gFluidViscosity, gSpecificGravity)
-        ' Only fractional concentrations with an index below 9 are interpolated; index 9 and 10
+        ' Only fractional concentrations with an index below 10 are interpolated; index 10
         ' results are used as they are. A value within Single precision of a multiple of 10 also
         ' skips interpolation.
-        If tmpindex < 9 And Not NoInterp Then
+        If tmpindex < 10 And Not NoInterp Then
             CalcEthGlyViscosity(tmpindex + 1, tmpVisc, tmpSG)
             ' x runs on the tenths scale: 35 gives 3.5, halfway between the index 3 and index 4
             ' results.

@@ -481,7 +481,12 @@ Partial Public Class MainForm
 
     Private Sub txtFluidSpecificHeat_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFluidSpecificHeat.TextChanged
         If AdvancedNumericCheck(txtFluidSpecificHeat.Text, False, True) Then
-            gSpecificHeat = Val(txtFluidSpecificHeat.Text)
+            If rbMetricUnits.Checked Then
+                ' Specific heat is stored in BTU/lb-°F. Metric input is taken as kJ/kgK.
+                gSpecificHeat = ConvertBTUperLB_KGK(Val(txtFluidSpecificHeat.Text), False, False)
+            Else
+                gSpecificHeat = Val(txtFluidSpecificHeat.Text)
+            End If
         End If
         ' The correction factor and fluid properties are recomputed only for the "Other" fluid.
         ' For other fluids the specific heat is just stored.

@@ -16,13 +16,15 @@ Partial Public Class MainForm
         If rbEnglishUnits.Checked = True Then 'Test English units state
             Me.lblFluidTempUnit.Text = "˚F"
             Me.lblFluidSHUnit.Text = "BTU/lb-˚F"
+            Me.lblFluidVPUnit.Text = "PSIa"
             'GLOBAL INPUTS -----------------------------------------------------------------------
             If gUnits = "METRIC" Then
                 gUpdating = True
                 txtMinFluidTemperature.Text = ConvertDegF_DegC(txtMinFluidTemperature.Text, False, True)
                 ' The specific heat is converted from the stored gSpecificHeat rather than from
                 ' the textbox text, so the shown value is rebuilt from the global on each switch.
-                txtFluidSpecificHeat.Text = ConvertBTUperLB_KGK(gSpecificHeat, False, True)
+                txtFluidSpecificHeat.Text = Format(gSpecificHeat, "#0.00")
+                txtFluidVP.Text = Format(gVaporPressure, "#0.0")
             End If
             '------------------------------------------------------------------------------------
             'TEMPERATURE LOAD UNITS
@@ -167,12 +169,14 @@ Partial Public Class MainForm
 
             Me.lblFluidTempUnit.Text = "˚C"
             Me.lblFluidSHUnit.Text = "kJ/kgK"
+            Me.lblFluidVPUnit.Text = "BARa"
             'GLOBAL INPUTS -----------------------------------------------------------------------
             If gUnits = "ENGLISH" Then
                 gUpdating = True
                 ' True converts to Celsius, e.g. 212 becomes "100.00".
                 txtMinFluidTemperature.Text = ConvertDegF_DegC(txtMinFluidTemperature.Text, True, True)
                 txtFluidSpecificHeat.Text = ConvertBTUperLB_KGK(gSpecificHeat, True, True)
+                txtFluidVP.Text = ConvertPSI_Bar(gVaporPressure, True, True)
             End If
             '------------------------------------------------------------------------------------
 

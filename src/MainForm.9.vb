@@ -22,7 +22,7 @@ Partial Public Class MainForm
         Call LockFluidConcentration()
 
         cboxFluidType.Enabled = False
-        cboxFluidType.SelectedItem = "Water"
+        If cboxFluidType.Items.Count > 0 Then cboxFluidType.SelectedIndex = 0
 
         ' Held in °F; the display is converted for metric below.
         gFluidTemperature = 60.0
@@ -33,13 +33,14 @@ Partial Public Class MainForm
 
         If rbMetricUnits.Checked Then
             txtMinFluidTemperature.Text = ConvertDegF_DegC(gFluidTemperature, True, True)
+            txtFluidSpecificHeat.Text = ConvertBTUperLB_KGK(gSpecificHeat, True, True)
         Else
             txtMinFluidTemperature.Text = Format(gFluidTemperature, "#0.00")
+            txtFluidSpecificHeat.Text = Format(gSpecificHeat, "#0.00")
         End If
 
         txtFluidViscosity.Text = Format(gFluidViscosity, "#0.00")
         txtFluidSpecificGravity.Text = Format(gSpecificGravity, "#0.00")
-        txtFluidSpecificHeat.Text = Format(gSpecificHeat, "#0.00")
         txtFluidConcentration.Text = Format(gFluidConcentration, "##0")
 
         Call UpdateVelocity()
@@ -196,8 +197,6 @@ Partial Public Class MainForm
             If gFluidCode <> "Other" Then
                 txtFluidViscosity.Text = Format(gFluidViscosity, "#0.00")
                 txtFluidSpecificGravity.Text = Format(gSpecificGravity, "#0.00")
-                txtFluidSpecificHeat.Text = Format(gSpecificHeat, "#0.00")
-                txtFluidVP.Text = Format(gVaporPressure, "#0.00")
             End If
         End If
 
@@ -250,14 +249,11 @@ Partial Public Class MainForm
 
             End If
 
-            ' For "Other" the user-entered properties are left as typed. The vapour pressure
-            ' written here is in psi; UpdateFluidProperties rewrites txtFluidVP in the chosen
-            ' units afterwards.
+            ' For "Other" the user-entered properties are left as typed. UpdateFluidProperties
+            ' writes the specific heat and vapour pressure in the chosen units afterwards.
             If gFluidCode <> "Other" Then
                 txtFluidViscosity.Text = Format(gFluidViscosity, "#0.00")
                 txtFluidSpecificGravity.Text = Format(gSpecificGravity, "#0.00")
-                txtFluidSpecificHeat.Text = Format(gSpecificHeat, "#0.00")
-                txtFluidVP.Text = Format(gVaporPressure, "#0.00")
             End If
         End If
 
@@ -343,9 +339,11 @@ Partial Public Class MainForm
         Else
             lSpecificHeat = gSpecificHeat
         End If
+        ' The "Other" fluid keeps the specific heat as typed.
+        If gFluidCode <> "Other" Then txtFluidSpecificHeat.Text = Format(lSpecificHeat, "#0.00")
+        If gFluidCode = "Other" Then gKinematicViscosity = gFluidViscosity / gSpecificGravity / 92903.04
 
         If gUnits = "METRIC" Then
-            ' Replaces the psi text the handlers have just written, so this must run after them.
             txtFluidVP.Text = ConvertPSI_Bar(gVaporPressure, True, True)
         Else
             txtFluidVP.Text = Format(gVaporPressure, "#0.0")
@@ -595,7 +593,7 @@ Partial Public Class MainForm
         If gFluidConcentration < 10 Or gFluidConcentration > 100 Then
             gOutsideofRange = True
         Else
-            gOutsideofRange = False
+            gOutsideofRange = CkTempLimit(gFluidTemperature, gFluidConcentration)
         End If
 
         If gOutsideofRange Then
@@ -622,8 +620,6 @@ Partial Public Class MainForm
             If gFluidCode <> "Other" Then
                 txtFluidViscosity.Text = Format(gFluidViscosity, "#0.00")
                 txtFluidSpecificGravity.Text = Format(gSpecificGravity, "#0.00")
-                txtFluidSpecificHeat.Text = Format(gSpecificHeat, "#0.00")
-                txtFluidVP.Text = Format(gVaporPressure, "#0.00")
             End If
         End If
 
