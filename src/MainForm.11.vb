@@ -334,7 +334,7 @@ Partial Public Class MainForm
         gKValue(3, 5) = 0.34 '1.5"
         gKValue(3, 6) = 0.3 '2" 
         gKValue(3, 7) = 0.29 '2.5"
-        gKValue(3, 8) = 0.39 '3"
+        gKValue(3, 8) = 0.29 '3"
         gKValue(3, 9) = 0.27 '4"
         gKValue(3, 10) = 0.27 '5"
         gKValue(3, 11) = 0.24 '6"

@@ -66,7 +66,7 @@ Partial Public Class MainForm
 			gFriction = gTotalDrop / gPipeTEL * 100 'In metric world; this is [m/100m]
 
 			If rbMetricUnits.Checked Then
-				txtPDLoss.Text = ConvertFeet_Meters(gFriction, True, True)
+				txtPDLoss.Text = Format(gFriction, "#,##0.00")
 			Else
 				txtPDLoss.Text = Format(gFriction, "#,##0.00")
 			End If
@@ -135,7 +135,7 @@ Partial Public Class MainForm
 		' Only the exact uppercase "METRIC" selects metric display. Any other value falls through
 		' to imperial.
 		If gUnits = "METRIC" Then
-			txtPDLoss.Text = ConvertFeet_Meters(gFriction, True, True)
+			txtPDLoss.Text = Format(gFriction, "#0.00")
 			txtPDLength.Text = ConvertFeet_Meters(gPipeTEL, True, True)
 			txtPDFlow.Text = ConvertGPM_CMH(gFlowRate, True, True)
 		Else

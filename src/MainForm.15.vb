@@ -1417,7 +1417,7 @@ Partial Public Class MainForm
         gSDValues(11, 3) = 871.489
         gSDSize(12, 1) = "HG-3 8x6 Flanged"
         gSDValues(12, 1) = 871.489
-        gSDSize(12, 2) = "HG-3 8x6 Flanged"
+        gSDSize(12, 2) = "HH-3 8x8 Flanged"
         gSDValues(12, 2) = 1448.076
         ' Row 13 (size 10) is the highest valve row. Its second column, 2187.975, is the largest
         ' flow factor in the table.

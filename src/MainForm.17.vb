@@ -35,7 +35,7 @@ Partial Public Class MainForm
 
             TabControl1.Width = 838
             If gUnits = "METRIC" Then
-                txtPDLoss.Text = ConvertFeet_Meters(gFriction, True, True)
+                txtPDLoss.Text = Format(gFriction, "#0.00")
                 txtPDFlow.Text = ConvertGPM_CMH(gFlowRate, True, True)
                 ' A run the user already typed is kept. Only a blank or zero run is seeded from
                 ' gPipeTEL.
@@ -116,7 +116,7 @@ Partial Public Class MainForm
         If rbMetricUnits.Checked = True Then
             ' In English units a blank or zero run leaves tempTEL at 0. The text is converted
             ' implicitly to Double.
-            tempTEL = ConvertFeet_Meters(txtPDRun.Text, True, False)               'linear Run in Meter
+            tempTEL = ConvertFeet_Meters(txtPDRun.Text, False, False)               'linear Run in Meter
         ElseIf Val(txtPDRun.Text) > 0 Then
             tempTEL = txtPDRun.Text                             'linear Run in Feet
         End If
@@ -301,7 +301,7 @@ Partial Public Class MainForm
         'txtPDLength
         If rbMetricUnits.Checked = True Then
             ' tempTEL is always in feet here, so metric mode converts it back for display.
-            txtPDLength.Text = ConvertFeet_Meters(tempTEL, False, True)
+            txtPDLength.Text = ConvertFeet_Meters(tempTEL, True, True)
         Else
             txtPDLength.Text = Format(tempTEL, "#0.00")
         End If
@@ -500,11 +500,11 @@ Partial Public Class MainForm
             DetermineTEL = DetermineTEL / (gFriction / 100)
         ElseIf InpUnit = 3 Then 'Feet
             ' A metric head loss in meters becomes feet before dividing by the friction rate.
-            If rbMetricUnits.Checked = True Then InpValue = ConvertFeet_Meters(InpValue, True, False)
+            If rbMetricUnits.Checked = True Then InpValue = ConvertFeet_Meters(InpValue, False, False)
             DetermineTEL = InpValue
             DetermineTEL = DetermineTEL / (gFriction / 100)
         ElseIf InpUnit = 4 Then 'tel value (ft)
-            If rbMetricUnits.Checked = True Then InpValue = ConvertFeet_Meters(InpValue, True, False)
+            If rbMetricUnits.Checked = True Then InpValue = ConvertFeet_Meters(InpValue, False, False)
             DetermineTEL = InpValue
         Else
             DetermineTEL = 0
@@ -521,6 +521,10 @@ Partial Public Class MainForm
 
     Private Sub cboxPDUnits3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxPDUnits3.SelectedIndexChanged
         If AdvancedNumericCheck(txtPDComp3.Text, True, True) Then CalcTotalEquivLength()
+    End Sub
+
+    Private Sub cboxPDUnits4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxPDUnits4.SelectedIndexChanged
+        If AdvancedNumericCheck(txtPDComp4.Text, True, True) Then CalcTotalEquivLength()
     End Sub
 
     Private Sub cboxElevation_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxElevation.SelectedIndexChanged

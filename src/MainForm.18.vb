@@ -566,7 +566,7 @@ Partial Public Class MainForm
             ReducerToSelect = 0
         End If
 
-        If Me.cboxPipeSize.SelectedIndex < 20 Then
+        If Me.cboxPipeSize.SelectedIndex < 19 Then
             For j As Integer = 1 To 5
                 ' Blank reducer entries are skipped the same way, and the "Reducer " prefix is
                 ' likewise part of the saved match.

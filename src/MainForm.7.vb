@@ -76,35 +76,47 @@ Partial Public Class MainForm
             If gUnits = "METRIC" Then
                 txtPDLength.Text = ConvertFeet_Meters(txtPDLength.Text, False, True)
                 txtPDTotal.Text = ConvertFeet_Meters(txtPDTotal.Text, False, True)
-                txtPDLoss.Text = ConvertFeet_Meters(txtPDLoss.Text, False, True)
                 txtPDRun.Text = ConvertFeet_Meters(txtPDRun.Text, False, True) 'IS THIS NECESSARY?
                 'CV CONVERSION
-                If cboxPDUnits1.SelectedIndex = 2 Then
+                If cboxPDUnits1.SelectedIndex = 1 Then
                     txtPDComp1.Text = ConvertCv_Kv(txtPDComp1.Text, False, True)
                 End If
-                If cboxPDUnits2.SelectedIndex = 2 Then
+                If cboxPDUnits2.SelectedIndex = 1 Then
                     txtPDComp2.Text = ConvertCv_Kv(txtPDComp2.Text, False, True)
                 End If
-                If cboxPDUnits3.SelectedIndex = 2 Then
+                If cboxPDUnits3.SelectedIndex = 1 Then
                     txtPDComp3.Text = ConvertCv_Kv(txtPDComp3.Text, False, True)
                 End If
-                If cboxPDUnits4.SelectedIndex = 2 Then
+                If cboxPDUnits4.SelectedIndex = 1 Then
                     txtPDComp4.Text = ConvertCv_Kv(txtPDComp4.Text, False, True)
                 End If
                 'PSI CONVERSION
-                If cboxPDUnits1.SelectedIndex = 3 Then
+                If cboxPDUnits1.SelectedIndex = 2 Then
                     txtPDComp1.Text = ConvertPSI_Bar(txtPDComp1.Text, False, True)
                 End If
-                If cboxPDUnits2.SelectedIndex = 3 Then
+                If cboxPDUnits2.SelectedIndex = 2 Then
                     txtPDComp2.Text = ConvertPSI_Bar(txtPDComp2.Text, False, True)
                 End If
-                If cboxPDUnits3.SelectedIndex = 3 Then
+                If cboxPDUnits3.SelectedIndex = 2 Then
                     txtPDComp3.Text = ConvertPSI_Bar(txtPDComp3.Text, False, True)
                 End If
-                If cboxPDUnits4.SelectedIndex = 3 Then
+                If cboxPDUnits4.SelectedIndex = 2 Then
                     txtPDComp4.Text = ConvertPSI_Bar(txtPDComp4.Text, False, True)
                 End If
                 'FEET CONVERSION
+                If cboxPDUnits1.SelectedIndex = 3 Then
+                    txtPDComp1.Text = ConvertFeet_Meters(txtPDComp1.Text, False, True)
+                End If
+                If cboxPDUnits2.SelectedIndex = 3 Then
+                    txtPDComp2.Text = ConvertFeet_Meters(txtPDComp2.Text, False, True)
+                End If
+                If cboxPDUnits3.SelectedIndex = 3 Then
+                    txtPDComp3.Text = ConvertFeet_Meters(txtPDComp3.Text, False, True)
+                End If
+                If cboxPDUnits4.SelectedIndex = 3 Then
+                    txtPDComp4.Text = ConvertFeet_Meters(txtPDComp4.Text, False, True)
+                End If
+                'EQUIV LEN CONVERSION
                 If cboxPDUnits1.SelectedIndex = 4 Then
                     txtPDComp1.Text = ConvertFeet_Meters(txtPDComp1.Text, False, True)
                 End If
@@ -115,19 +127,6 @@ Partial Public Class MainForm
                     txtPDComp3.Text = ConvertFeet_Meters(txtPDComp3.Text, False, True)
                 End If
                 If cboxPDUnits4.SelectedIndex = 4 Then
-                    txtPDComp4.Text = ConvertFeet_Meters(txtPDComp4.Text, False, True)
-                End If
-                'INCHES CONVERSION
-                If cboxPDUnits1.SelectedIndex = 5 Then
-                    txtPDComp1.Text = ConvertFeet_Meters(txtPDComp1.Text, False, True)
-                End If
-                If cboxPDUnits2.SelectedIndex = 5 Then
-                    txtPDComp2.Text = ConvertFeet_Meters(txtPDComp2.Text, False, True)
-                End If
-                If cboxPDUnits3.SelectedIndex = 5 Then
-                    txtPDComp3.Text = ConvertFeet_Meters(txtPDComp3.Text, False, True)
-                End If
-                If cboxPDUnits4.SelectedIndex = 5 Then
                     txtPDComp4.Text = ConvertFeet_Meters(txtPDComp4.Text, False, True)
                 End If
             End If
@@ -227,35 +226,47 @@ Partial Public Class MainForm
             If gUnits = "ENGLISH" Then 'ARE YOU THERE?
                 txtPDLength.Text = ConvertFeet_Meters(txtPDLength.Text, True, True)
                 txtPDTotal.Text = ConvertFeet_Meters(txtPDTotal.Text, True, True)
-                txtPDLoss.Text = ConvertFeet_Meters(txtPDLoss.Text, True, True)
                 txtPDRun.Text = ConvertFeet_Meters(txtPDRun.Text, True, True) 'IS THIS NECESSARY?
                 'CV CONVERSION
-                If cboxPDUnits1.SelectedIndex = 2 Then
+                If cboxPDUnits1.SelectedIndex = 1 Then
                     txtPDComp1.Text = ConvertCv_Kv(txtPDComp1.Text, True, True)
                 End If
-                If cboxPDUnits2.SelectedIndex = 2 Then
+                If cboxPDUnits2.SelectedIndex = 1 Then
                     txtPDComp2.Text = ConvertCv_Kv(txtPDComp2.Text, True, True)
                 End If
-                If cboxPDUnits3.SelectedIndex = 2 Then
+                If cboxPDUnits3.SelectedIndex = 1 Then
                     txtPDComp3.Text = ConvertCv_Kv(txtPDComp3.Text, True, True)
                 End If
-                If cboxPDUnits4.SelectedIndex = 2 Then
+                If cboxPDUnits4.SelectedIndex = 1 Then
                     txtPDComp4.Text = ConvertCv_Kv(txtPDComp4.Text, True, True)
                 End If
                 'PSI CONVERSION
-                If cboxPDUnits1.SelectedIndex = 3 Then
+                If cboxPDUnits1.SelectedIndex = 2 Then
                     txtPDComp1.Text = ConvertPSI_Bar(txtPDComp1.Text, True, True)
                 End If
-                If cboxPDUnits2.SelectedIndex = 3 Then
+                If cboxPDUnits2.SelectedIndex = 2 Then
                     txtPDComp2.Text = ConvertPSI_Bar(txtPDComp2.Text, True, True)
                 End If
-                If cboxPDUnits3.SelectedIndex = 3 Then
+                If cboxPDUnits3.SelectedIndex = 2 Then
                     txtPDComp3.Text = ConvertPSI_Bar(txtPDComp3.Text, True, True)
                 End If
-                If cboxPDUnits4.SelectedIndex = 3 Then
+                If cboxPDUnits4.SelectedIndex = 2 Then
                     txtPDComp4.Text = ConvertPSI_Bar(txtPDComp4.Text, True, True)
                 End If
                 'FEET CONVERSION
+                If cboxPDUnits1.SelectedIndex = 3 Then
+                    txtPDComp1.Text = ConvertFeet_Meters(txtPDComp1.Text, True, True)
+                End If
+                If cboxPDUnits2.SelectedIndex = 3 Then
+                    txtPDComp2.Text = ConvertFeet_Meters(txtPDComp2.Text, True, True)
+                End If
+                If cboxPDUnits3.SelectedIndex = 3 Then
+                    txtPDComp3.Text = ConvertFeet_Meters(txtPDComp3.Text, True, True)
+                End If
+                If cboxPDUnits4.SelectedIndex = 3 Then
+                    txtPDComp4.Text = ConvertFeet_Meters(txtPDComp4.Text, True, True)
+                End If
+                'EQUIV LEN CONVERSION
                 If cboxPDUnits1.SelectedIndex = 4 Then
                     txtPDComp1.Text = ConvertFeet_Meters(txtPDComp1.Text, True, True)
                 End If
@@ -266,19 +277,6 @@ Partial Public Class MainForm
                     txtPDComp3.Text = ConvertFeet_Meters(txtPDComp3.Text, True, True)
                 End If
                 If cboxPDUnits4.SelectedIndex = 4 Then
-                    txtPDComp4.Text = ConvertFeet_Meters(txtPDComp4.Text, True, True)
-                End If
-                'INCHES CONVERSION
-                If cboxPDUnits1.SelectedIndex = 5 Then
-                    txtPDComp1.Text = ConvertFeet_Meters(txtPDComp1.Text, True, True)
-                End If
-                If cboxPDUnits2.SelectedIndex = 5 Then
-                    txtPDComp2.Text = ConvertFeet_Meters(txtPDComp2.Text, True, True)
-                End If
-                If cboxPDUnits3.SelectedIndex = 5 Then
-                    txtPDComp3.Text = ConvertFeet_Meters(txtPDComp3.Text, True, True)
-                End If
-                If cboxPDUnits4.SelectedIndex = 5 Then
                     txtPDComp4.Text = ConvertFeet_Meters(txtPDComp4.Text, True, True)
                 End If
             End If

@@ -3,7 +3,7 @@ Public Class CvTests
 
     <Fact>
     Public Sub CvAndKnownFlowGiveHead_ThenUnknownFlowGivesHead_KnownPairGivesCv()
-        Form.TabControl1.SelectedIndex = 1
+        ShowTab(1)
         Type(Form.txtCVCv, "5")
         Type(Form.txtCVKNFlow, "10")
         Assert.Equal(9.24, Num(Form.txtCVKNHead), 2)
@@ -23,7 +23,7 @@ Public Class CvTests
 
     <Fact>
     Public Sub MetricGivesKv()
-        Form.TabControl1.SelectedIndex = 1
+        ShowTab(1)
         Type(Form.txtCVKNFlow, "10")
         Type(Form.txtCVKNHead, "9.24")
         Assert.Equal(5.0, Num(Form.txtCVCv), 2)

@@ -1,14 +1,9 @@
 Public Class FlowPressureDropTests
     Inherits FormDriver
 
-    Private Sub ShowPipeTab()
-        Form.TabControl1.SelectedIndex = 2
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub MaterialSizeAndFlowGiveVelocityLossAndCost()
-        ShowPipeTab()
+        ShowTab(2)
         Form.cboxPipeMaterial.SelectedIndex = 0
         Form.cboxPipeSize.SelectedIndex = 8
         Type(Form.txtPipeFlow, "200")
@@ -28,7 +23,7 @@ Public Class FlowPressureDropTests
 
     <Fact>
     Public Sub SizePastTheTableWarns_LossPastRangeShowsOutOfRange()
-        ShowPipeTab()
+        ShowTab(2)
         Form.cboxPipeMaterial.SelectedIndex = 2
         Dim messages = PressingOK(Sub() Form.cboxPipeSize.SelectedIndex = 16)
         Assert.Equal({"Program only goes up to 16 in for PVC Pipe"}, messages)
@@ -43,7 +38,7 @@ Public Class FlowPressureDropTests
 
     <Fact>
     Public Sub MetricAndBackKeepFlowVelocityAndCost()
-        ShowPipeTab()
+        ShowTab(2)
         Form.cboxPipeMaterial.SelectedIndex = 0
         Form.cboxPipeSize.SelectedIndex = 8
         Type(Form.txtPipeFlow, "100")

@@ -29,7 +29,7 @@ Public Class FluidPropertiesTests
         Type(Form.txtTLFlow, "10")
         Assert.InRange(Num(Form.txtTLLoad), 40, 48)
 
-        Form.TabControl1.SelectedIndex = 2
+        ShowTab(2)
         Form.cboxPipeMaterial.SelectedIndex = 0
         Form.cboxPipeSize.SelectedIndex = 8
         Type(Form.txtPipeFlow, "10")
@@ -76,7 +76,7 @@ Public Class FluidPropertiesTests
         Assert.Equal("BARa", Form.lblFluidVPUnit.Text)
         Assert.Equal(14.7, Num(Form.txtTLKw), 0)
 
-        Form.TabControl1.SelectedIndex = 1
+        ShowTab(1)
         ChooseFluid(0, "50", "100")
         Assert.Equal("0.12", Form.txtFluidVP.Text)
 

@@ -20,6 +20,19 @@ Public MustInherit Class FormDriver
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Picks a tab as a user does, the tab strip taking the focus first.</summary>
+    Protected Sub ShowTab(index As Integer)
+        Form.TabControl1.Focus()
+        Form.TabControl1.SelectedIndex = index
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a lock picture.</summary>
+    Protected Shared Sub ClickOn(target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Reads a result box as a number, separators removed.</summary>
     Protected Shared Function Num(box As Control) As Double
         Return Val(Replace(box.Text, ",", ""))

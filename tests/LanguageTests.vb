@@ -3,8 +3,7 @@ Public Class LanguageTests
 
     <Fact>
     Public Sub EspanolChangesCaptionsAndEnglishBringsThemBack()
-        Form.TabControl1.SelectedIndex = 1
-        Application.DoEvents()
+        ShowTab(1)
         Form.rbLanguageTALDEVAN.PerformClick()
         Application.DoEvents()
         Assert.True(Form.lblCvTALDEVANInstructions.Visible)
