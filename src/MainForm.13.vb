@@ -47,9 +47,8 @@ Partial Public Class MainForm
             lblSuctionLossUnits.Text = IIf(rbLanguageENG.Checked = True, "Meters", "Metros")
             lblNPSHDimZUnits.Text = IIf(rbLanguageENG.Checked = True, "Meters", "Metros")
             lblNPSHAnswerUnits.Text = IIf(rbLanguageENG.Checked = True, "Meters", "Metros")
-            ' This label is not translated. Metric shows absolute pressure and imperial shows
-            ' gauge pressure, so switching units also switches the reference shown.
-            lblNPSHPointAUnits.Text = "BARa"
+            ' This label is not translated. Both unit systems show gauge pressure.
+            lblNPSHPointAUnits.Text = "BARg"
             lblCVConvUNmeters.Text = IIf(rbLanguageENG.Checked = True, "Meters", "Metros")
             lblCSConvMeters.Text = IIf(rbLanguageENG.Checked = True, "Meters", "Metros")
         Else

@@ -252,7 +252,7 @@ Partial Public Class MainForm
                     gCSFindingCV = False
                     Exit Sub
                     'FOUND POINTER = I ONE STEP BACK
-                ElseIf cvValue < i * gCSValues(tempIndex, 2, 3) Then
+                ElseIf cvValue < i * gCSValues(tempIndex, 2, 3) + gCSValues(tempIndex, 2, 1) Then
                     ' Sx1 and Sx2 are Integer, so CInt rounds the grid positions when the step is
                     ' fractional.
                     Sx1 = (CInt((i - 1) * gCSValues(tempIndex, 2, 3) + gCSValues(tempIndex, 2, 1)))
@@ -271,7 +271,7 @@ Partial Public Class MainForm
                 ' gives 8.00 flow.
                 gCSActualFlow = Math.Sqrt(gCSActualPSILoss * (Val(txtCSCvValue.Text) ^ 2)) * gCSCorrection
                 'pressure = (gpm/CV/correction)^2
-                txtCSFlow.Text = Format(gCSActualFlow, "#0.00")
+                txtCSFlow.Text = IIf(rbMetricUnits.Checked, ConvertGPM_CMH(gCSActualFlow, True, True), Format(gCSActualFlow, "#0.00"))
             End If
         Else
 
@@ -441,14 +441,13 @@ Partial Public Class MainForm
         Dim tempValue
         tempValue = Val(textBoxValve)
         If gCSHeadMode = "PRESSURE" Then
-            If gUnits = "METRIC" Then
+            If rbMetricUnits.Checked Then
                 tempValue = ConvertPSI_Bar(tempValue, False, False)
             End If
         Else
-            If gUnits = "METRIC" Then
+            If rbMetricUnits.Checked Then
                 tempValue = ConvertFeet_Meters(tempValue, False, False)
-            End If
-            If gCSHeadUnits = "INCHES" Then
+            ElseIf gCSHeadUnits = "INCHES" Then
                 tempValue = ConvertInches_Feet(tempValue, True, False)
             End If
             tempValue = ConvertFeet_PSI(tempValue, True, False)
@@ -612,14 +611,14 @@ Partial Public Class MainForm
             cboxElevation.Items.Add("10,000")
             lblNPSHEleUnits.Text = IIf(rbLanguageENG.Checked, "Feet", "Pies")
         Else
-            cboxElevation.Items.Add("3,300")
-            cboxElevation.Items.Add("6,600")
-            cboxElevation.Items.Add("9,800")
-            cboxElevation.Items.Add("13,100")
-            cboxElevation.Items.Add("16,400")
-            cboxElevation.Items.Add("19,600")
-            cboxElevation.Items.Add("26,200")
-            cboxElevation.Items.Add("32,800")
+            cboxElevation.Items.Add("305")
+            cboxElevation.Items.Add("610")
+            cboxElevation.Items.Add("914")
+            cboxElevation.Items.Add("1,219")
+            cboxElevation.Items.Add("1,524")
+            cboxElevation.Items.Add("1,829")
+            cboxElevation.Items.Add("2,438")
+            cboxElevation.Items.Add("3,048")
             lblNPSHEleUnits.Text = IIf(rbLanguageENG.Checked, "Meters", "Metros")
 
         End If

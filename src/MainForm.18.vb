@@ -458,7 +458,7 @@ Partial Public Class MainForm
             If rbEnglishUnits.Checked Then
                 gNPSHPressreA = Val(txtNPSHPointA.Text)
             Else
-                gNPSHPressreA = ConvertPSI_Bar(txtNPSHPointA.Text, True, False)
+                gNPSHPressreA = ConvertPSI_Bar(txtNPSHPointA.Text, False, False)
             End If
 
             gNPSHPressreA = ConvertFeet_PSI(gNPSHPressreA, False, False)
