@@ -36,6 +36,7 @@ Partial Public Class MainForm
                 ' Each switch rounds to two decimals, so repeated switching can drift: 1 GPM
                 ' becomes "0.23" m^3/h, and that returns as "1.01" GPM.
                 txtTLFlow.Text = ConvertGPM_CMH(txtTLFlow.Text, False, True) 'Convert to GPM
+                txtTLLoad.Text = ConvertMBH_KW(txtTLLoad.Text, False, True) 'Convert to MBH
             End If
             Me.lblTempUnit.Text = "˚F"
             Me.lblTempUnit2.Text = "˚F"
@@ -188,6 +189,7 @@ Partial Public Class MainForm
                 txtTLTempLow.Text = ConvertDegF_DegC(txtTLTempLow.Text, True, True)
                 txtTLTempHigh.Text = ConvertDegF_DegC(txtTLTempHigh.Text, True, True)
                 txtTLFlow.Text = ConvertGPM_CMH(txtTLFlow.Text, True, True) 'Convert to CMH
+                txtTLLoad.Text = ConvertMBH_KW(txtTLLoad.Text, True, True) 'Convert to KW
             End If
             Me.lblTempUnit.Text = "˚C"
             Me.lblTempUnit2.Text = "˚C"
