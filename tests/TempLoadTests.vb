@@ -34,6 +34,8 @@ Public Class TempLoadTests
         Type(Form.txtTLLoad, "100")
         Form.rbMetricUnits.PerformClick()
         Application.DoEvents()
+        Assert.Equal(7.22, Num(Form.txtTLTempLow), 2)
+        Assert.Equal(12.78, Num(Form.txtTLTempHigh), 2)
         Assert.Equal(29, Num(Form.txtTLLoad), 0)
         Assert.Equal(4.5, Num(Form.txtTLFlow), 1)
 
