@@ -116,7 +116,7 @@ Partial Public Class MainForm
         If rbMetricUnits.Checked = True Then
             ' In English units a blank or zero run leaves tempTEL at 0. The text is converted
             ' implicitly to Double.
-            tempTEL = ConvertFeet_Meters(txtPDRun.Text, False, False)               'linear Run in Meter
+            tempTEL = ConvertFeet_Meters(txtPDRun.Text, False, False)               'linear Run, typed in Meters, in Feet
         ElseIf Val(txtPDRun.Text) > 0 Then
             tempTEL = txtPDRun.Text                             'linear Run in Feet
         End If
