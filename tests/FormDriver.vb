@@ -56,9 +56,12 @@ Public MustInherit Class FormDriver
                 Next
             End Sub
         timer.Start()
-        action()
-        Application.DoEvents()
-        timer.Dispose()
+        Try
+            action()
+            Application.DoEvents()
+        Finally
+            timer.Dispose()
+        End Try
         Return seen
     End Function
 
