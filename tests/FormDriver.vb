@@ -8,6 +8,9 @@ Public MustInherit Class FormDriver
 
     Protected Sub New()
         Form = New TALDEVAN.MainForm()
+        ' Each window opens where the last one did, not cascaded off the screen that Print copies.
+        Form.StartPosition = FormStartPosition.Manual
+        Form.Location = Point.Empty
         Form.Show()
         Application.DoEvents()
     End Sub
