@@ -27,7 +27,7 @@ Public Class FluidPropertiesTests
         Type(Form.txtTLTempLow, "45")
         Type(Form.txtTLTempHigh, "55")
         Type(Form.txtTLFlow, "10")
-        Assert.InRange(Num(Form.txtTLLoad), 40, 48)
+        Assert.Equal(40, Num(Form.txtTLLoad), 0)
 
         ShowTab(2)
         Form.cboxPipeMaterial.SelectedIndex = 0
