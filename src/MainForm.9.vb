@@ -339,9 +339,13 @@ Partial Public Class MainForm
         Else
             lSpecificHeat = gSpecificHeat
         End If
-        ' The "Other" fluid keeps the specific heat as typed.
-        If gFluidCode <> "Other" Then txtFluidSpecificHeat.Text = Format(lSpecificHeat, "#0.00")
-        If gFluidCode = "Other" Then gKinematicViscosity = gFluidViscosity / gSpecificGravity / 92903.04
+        ' The "Other" fluid keeps the specific heat as typed; its kinematic viscosity is worked
+        ' out here from what was typed.
+        If gFluidCode = "Other" Then
+            gKinematicViscosity = gFluidViscosity / gSpecificGravity / 92903.04
+        Else
+            txtFluidSpecificHeat.Text = Format(lSpecificHeat, "#0.00")
+        End If
 
         If gUnits = "METRIC" Then
             txtFluidVP.Text = ConvertPSI_Bar(gVaporPressure, True, True)
