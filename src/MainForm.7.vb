@@ -58,7 +58,7 @@ Partial Public Class MainForm
                     txtCVUNHead.Text = ConvertPSI_Bar(txtCVUNHead.Text, False, True)
                 End If
             End If
-            Me.lblCvKv.Text = "Cv Value"
+            Me.lblCvKv.Text = IIf(rbLanguageENG.Checked = True, "Cv Value", "Valor de Cv")
             '------------------------------------------------------------------------------------
             'PIPE LOSS
             Me.lblKnownFlowUnit.Text = "GPM"

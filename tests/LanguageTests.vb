@@ -9,6 +9,10 @@ Public Class LanguageTests
         Assert.True(Form.lblCvTALDEVANInstructions.Visible)
         Assert.False(Form.lblCvEngInstructions.Visible)
         Assert.Equal("Lengua", Form.lblLanguageFrame.Text)
+        Form.rbMetricUnits.PerformClick()
+        Form.rbEnglishUnits.PerformClick()
+        Application.DoEvents()
+        Assert.Equal("Valor de Cv", Form.lblCvKv.Text)
 
         Form.rbLanguageENG.PerformClick()
         Application.DoEvents()
