@@ -65,11 +65,7 @@ Partial Public Class MainForm
 
 			gFriction = gTotalDrop / gPipeTEL * 100 'In metric world; this is [m/100m]
 
-			If rbMetricUnits.Checked Then
-				txtPDLoss.Text = Format(gFriction, "#,##0.00")
-			Else
-				txtPDLoss.Text = Format(gFriction, "#,##0.00")
-			End If
+			txtPDLoss.Text = Format(gFriction, "#,##0.00")
 
 		End If
 
