@@ -22,38 +22,38 @@ Partial Public Class MainForm
         ElseIf gFluidViscosity = 10.0 Then
             cor_val = 0.95
         ElseIf gFluidViscosity > 1.0 And gFluidViscosity < 10.0 Then
-            ' Each band below interpolates on the line from (1, 1) to that band's own upper
-            ' breakpoint, not from the band's lower breakpoint. For 5: 1 + 4 * -0.05 / 9 = 0.978.
+            ' Each band below interpolates on the line from its lower breakpoint to its upper
+            ' one. For 5: 1 + 4 * -0.05 / 9 = 0.978.
             cor_val = interpret(1, 1, 10, 0.95, gFluidViscosity)
         ElseIf gFluidViscosity = 15.0 Then
             cor_val = 0.9
         ElseIf gFluidViscosity > 10.0 And gFluidViscosity < 15.0 Then
-            ' For 12 this gives 1 + 11 * -0.1 / 14 = 0.921, below the 0.95 set at exactly 10.
-            cor_val = interpret(1, 1, 15, 0.9, gFluidViscosity)
+            ' For 12 this gives 0.95 + 2 * -0.05 / 5 = 0.93.
+            cor_val = interpret(10, 0.95, 15, 0.9, gFluidViscosity)
         ElseIf gFluidViscosity = 25.0 Then
             cor_val = 0.85
         ElseIf gFluidViscosity > 15.0 And gFluidViscosity < 25.0 Then
-            cor_val = interpret(1, 1, 25, 0.85, gFluidViscosity)
+            cor_val = interpret(15, 0.9, 25, 0.85, gFluidViscosity)
         ElseIf gFluidViscosity = 35.0 Then
             cor_val = 0.8
         ElseIf gFluidViscosity > 25.0 And gFluidViscosity < 35.0 Then
-            cor_val = interpret(1, 1, 35, 0.8, gFluidViscosity)
+            cor_val = interpret(25, 0.85, 35, 0.8, gFluidViscosity)
         ElseIf gFluidViscosity = 60.0 Then
             cor_val = 0.75
         ElseIf gFluidViscosity > 35.0 And gFluidViscosity < 60.0 Then
-            cor_val = interpret(1, 1, 60, 0.75, gFluidViscosity)
+            cor_val = interpret(35, 0.8, 60, 0.75, gFluidViscosity)
         ElseIf gFluidViscosity = 100.0 Then
             cor_val = 0.7
         ElseIf gFluidViscosity > 60.0 And gFluidViscosity < 100.0 Then
-            cor_val = interpret(1, 1, 100, 0.7, gFluidViscosity)
+            cor_val = interpret(60, 0.75, 100, 0.7, gFluidViscosity)
         ElseIf gFluidViscosity = 200.0 Then
             cor_val = 0.65
         ElseIf gFluidViscosity > 100.0 And gFluidViscosity < 200.0 Then
-            cor_val = interpret(1, 1, 200, 0.65, gFluidViscosity)
+            cor_val = interpret(100, 0.7, 200, 0.65, gFluidViscosity)
         ElseIf gFluidViscosity = 500.0 Then
             cor_val = 0.6
         ElseIf gFluidViscosity > 200.0 And gFluidViscosity < 500.0 Then
-            cor_val = interpret(1, 1, 500, 0.6, gFluidViscosity)
+            cor_val = interpret(200, 0.65, 500, 0.6, gFluidViscosity)
         ElseIf gFluidViscosity > 500.0 Then
             ' Above the last breakpoint no factor is derived. txtCSViscosity is shown and the
             ' correction is 1, with no specific-gravity division.

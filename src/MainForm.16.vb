@@ -330,14 +330,10 @@ Partial Public Class MainForm
                 txtCSUserSetting.Text = Format((i * gCSValues(tempIndex, 1, 3) + gCSValues(tempIndex, 1, 1)), "#0.00")
             End If
 
-            ' Reached only when the target equals the first table entry, leaving no earlier point
-            ' to interpolate from.
+            ' Reached only when the target equals the first table entry. Interpolating from that
+            ' entry to the next gives its own setting.
             If i = 0 Then
-                txtCSUserSetting.BackColor = Color.Red
-                txtCSCvValue.Text = ""
-                gCSFindingCv = False
-                gCSFindingCv = False
-                Exit Sub
+                i = 1
             End If
 
 

@@ -71,4 +71,37 @@ Public Class CircuitSetterTests
         Assert.Equal(1.73, Val(Form.txtCSConvPSI.Text), 2)
         Assert.Equal(0.52, Num(Form.txtCSFlow), 2)
     End Sub
+
+    <Fact>
+    Public Sub ViscousFluidCorrectsTheFlowFromItsBand()
+        Form.ckboxCVTemperateWater.Checked = False
+        Form.cboxFluidType.SelectedIndex = 3
+        Type(Form.txtFluidSpecificGravity, "1")
+        Type(Form.txtFluidViscosity, "12")
+        ShowTab(5)
+        ChooseValve(Form.rbCSTypeCS, 0)
+        Type(Form.txtCSUserSetting, "0")
+        Type(Form.txtCSHead, "4")
+        ' 12 cP lies between 10 (0.95) and 15 (0.9): 0.93 of the water flow, 2.30 GPM.
+        Assert.Equal(2.14, Num(Form.txtCSFlow), 2)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsFollowTheTableBetweenItsPoints()
+        ShowTab(5)
+        ChooseValve(Form.rbCSTypeCS, 6)
+        Form.rbCSPreSetMode.PerformClick()
+        Type(Form.txtCSFlow, "14.4")
+        Type(Form.txtCSHead, "2.31")
+        ' Cv 14.4 lies just below the 1-1/2 CB's 14.5 at setting 20, before the next point at 24.
+        Assert.InRange(Num(Form.txtCSUserSetting), 20, 24)
+
+        ChooseValve(Form.rbCSTypeTDV, 10)
+        Type(Form.txtCSFlow, "165")
+        ' Cv 165 lies just below the 3 3DS's 165.26 at 70 % open.
+        Assert.InRange(Num(Form.txtCSUserSetting), 60, 70)
+        Form.rbCSGaugeMode.PerformClick()
+        Type(Form.txtCSUserSetting, "65")
+        Assert.InRange(Num(Form.txtCSCvValue), 129.19, 165.26)
+    End Sub
 End Class
