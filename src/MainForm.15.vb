@@ -1409,7 +1409,7 @@ Partial Public Class MainForm
         gSDValues(10, 1) = 358.569
         gSDSize(10, 2) = "FF-3 5x5 Flanged"
         gSDValues(10, 2) = 593.217
-        gSDSize(11, 1) = "GG-3 6x4 Flanged"
+        gSDSize(11, 1) = "GE-3 6x4 Flanged"
         gSDValues(11, 1) = 358.569
         gSDSize(11, 2) = "GF-3 6x5 Flanged"
         gSDValues(11, 2) = 593.217

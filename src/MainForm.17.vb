@@ -114,9 +114,9 @@ Partial Public Class MainForm
         'Calculates Total Pipe Equivalent Length in PD Calculation
 
         If rbMetricUnits.Checked = True Then
-            ' In English units a blank or zero run leaves tempTEL at 0. The text is converted
+            ' In either unit a blank or zero run leaves tempTEL at 0. The text is converted
             ' implicitly to Double.
-            tempTEL = ConvertFeet_Meters(txtPDRun.Text, False, False)               'linear Run, typed in Meters, in Feet
+            If Val(txtPDRun.Text) > 0 Then tempTEL = ConvertFeet_Meters(txtPDRun.Text, False, False)               'linear Run, typed in Meters, in Feet
         ElseIf Val(txtPDRun.Text) > 0 Then
             tempTEL = txtPDRun.Text                             'linear Run in Feet
         End If
@@ -431,7 +431,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub TextBox19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp2.TextChanged
-        If AdvancedNumericCheck(txtPDComp2.Text, True, True) Then CalcTotalEquivLength()
+        If AdvancedNumericCheck(txtPDComp2.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
     'Sub called by MainForm Load Required for the Pressure Drop Page
@@ -443,11 +443,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub TextBox18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp1.TextChanged
-        If AdvancedNumericCheck(txtPDComp1.Text, True, True) Then CalcTotalEquivLength()
+        If AdvancedNumericCheck(txtPDComp1.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
     Private Sub txtPDComp3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp3.TextChanged
-        If AdvancedNumericCheck(txtPDComp3.Text, True, True) Then CalcTotalEquivLength()
+        If AdvancedNumericCheck(txtPDComp3.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
     'Calculates the TEL for a given PD and Units
@@ -512,19 +512,19 @@ Partial Public Class MainForm
     End Function
 
     Private Sub cboxPDUnits1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxPDUnits1.SelectedIndexChanged
-        If AdvancedNumericCheck(txtPDComp1.Text, True, True) Then CalcTotalEquivLength()
+        If AdvancedNumericCheck(txtPDComp1.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
     Private Sub cboxPDUnits2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxPDUnits2.SelectedIndexChanged
-        If AdvancedNumericCheck(txtPDComp2.Text, True, True) Then CalcTotalEquivLength()
+        If AdvancedNumericCheck(txtPDComp2.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
     Private Sub cboxPDUnits3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxPDUnits3.SelectedIndexChanged
-        If AdvancedNumericCheck(txtPDComp3.Text, True, True) Then CalcTotalEquivLength()
+        If AdvancedNumericCheck(txtPDComp3.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
     Private Sub cboxPDUnits4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxPDUnits4.SelectedIndexChanged
-        If AdvancedNumericCheck(txtPDComp4.Text, True, True) Then CalcTotalEquivLength()
+        If AdvancedNumericCheck(txtPDComp4.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
     Private Sub cboxElevation_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboxElevation.SelectedIndexChanged

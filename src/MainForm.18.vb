@@ -294,7 +294,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub TextBox14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp4.TextChanged
-        If AdvancedNumericCheck(txtPDComp4.Text, True, True) Then
+        If AdvancedNumericCheck(txtPDComp4.Text, False, True) Then
             CalcTotalEquivLength()
         End If
     End Sub

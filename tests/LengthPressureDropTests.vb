@@ -31,6 +31,8 @@ Public Class LengthPressureDropTests
         Form.cboxPDUnits4.SelectedIndex = 4
         Application.DoEvents()
         Assert.Equal(518.86, Num(Form.txtPDLength), 1)
+        Assert.Empty(PressingOK(Sub() Type(Form.txtPDComp4, "10.5")))
+        Assert.Equal(519.36, Num(Form.txtPDLength), 1)
     End Sub
 
     <Fact>
@@ -86,6 +88,8 @@ Public Class LengthPressureDropTests
         Assert.Equal(152.4, Num(Form.txtPDLength), 1)
         Type(Form.txtPDReg90Qty, "1")
         Assert.Equal(155.1, Num(Form.txtPDLength), 1)
+        Type(Form.txtPDRun, "")
+        Assert.Equal(2.7, Num(Form.txtPDLength), 1)
 
         Form.rbEnglishUnits.PerformClick()
         Form.cboxPDUnits1.SelectedIndex = 2
