@@ -7,9 +7,9 @@ Partial Public Class MainForm
     ''@param none
     ''@return none
     Public Sub UpdateValveCorrectionFactor()
-        ' This exits before txtCSViscosity is hidden, so that box keeps whatever visibility it
-        ' had.
+        ' Temperate water hides txtCSViscosity too, since its correction is 1.
         If ckboxCVTemperateWater.Checked Then
+            txtCSViscosity.Visible = False
             gCSCorrection = 1
             Exit Sub
         End If
@@ -378,9 +378,8 @@ Partial Public Class MainForm
     ''@return none
     Public Sub UpdateEthlGlycol()
         Dim tmpindex As Integer
-        ' The \ operator first rounds the Double concentration to a whole number (half to even),
-        ' so 39.6 gives 4, not 3. The fraction test below then compares 3.96 with 4.
-        tmpindex = gFluidConcentration \ 10
+        ' Int takes the whole tenths down, so 39.6 gives 3 and is interpolated between 3 and 4.
+        tmpindex = Int(gFluidConcentration / 10)
         Dim tmpfrac As Single = CSng(gFluidConcentration / 10.0)
 
         Dim NoInterp As Boolean
@@ -513,10 +512,9 @@ Partial Public Class MainForm
     '/// @summary the calculation is part of CalcEthGlyViscosity function in its orginal state.
     '//! @summary Note this is just an attempt to get rid of the part of CalcEthGlyViscosity where it calculates the polynomial
     '/// @return result value of the equation
-    Private Function Calc_Poly(a As Double, b As Double, c As Double, d As Double, t As Integer) As Double
-        ' t is Integer, so a Double temperature is rounded to whole degrees (half to even) before
-        ' the cubic is evaluated. The t^4 and t^5 terms added in CalcEthGlyViscosity use the
-        ' unrounded temperature.
+    Private Function Calc_Poly(a As Double, b As Double, c As Double, d As Double, t As Double) As Double
+        ' The cubic takes the temperature as it is, like the t^4 and t^5 terms added in
+        ' CalcEthGlyViscosity.
         Return (a * Math.Pow(t, 3)) + (b * Math.Pow(t, 2)) + (c * t) + d
     End Function
 
