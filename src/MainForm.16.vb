@@ -572,6 +572,9 @@ Partial Public Class MainForm
             f = 0
         End If
 
+        font.Dispose()
+        font2.Dispose()
+        format.Dispose()
     End Sub
 
     Public Sub LoadPrintTextBox()

@@ -484,6 +484,7 @@ Partial Public Class MainForm
 
         Dim myRect As System.Drawing.Size = Me.MenuStrip1.Size
 
+        If gmemoryImage IsNot Nothing Then gmemoryImage.Dispose()
         gmemoryImage = New Bitmap(thisSOLEWidth.Width, thisSOLEWidth.Height, mygraphics)
 
         actualgraphic = Graphics.FromImage(gmemoryImage)
@@ -493,6 +494,8 @@ Partial Public Class MainForm
         actualgraphic.CopyFromScreen(TabControl1.Left + myRectX + 5,
                                      TabControl1.Top + myRectY + myRect.Height + 25,
                                      0, 0, thisSOLEWidth)
+        actualgraphic.Dispose()
+        mygraphics.Dispose()
 
         ' gmemoryImage must be filled before printing starts, since the page is drawn from it.
         LoadPrintTextBox()
