@@ -272,7 +272,7 @@ Partial Public Class MainForm
         gPipeFlowMax(16) = 40000
         gPipeFlowMax(17) = 45000
         gPipeFlowMax(18) = 70000
-        gPipeFlowMax(19) = 12000
+        gPipeFlowMax(19) = 120000
         gPipeFlowMax(20) = 100000
         gPipeFlowMax(21) = 200000
         gPipeFlowMax(22) = 400000
