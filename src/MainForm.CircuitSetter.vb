@@ -8,7 +8,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSTypeTDV.CheckedChanged
+    Private Sub rbCSTypeTDV_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSTypeTDV.CheckedChanged
         ' CheckedChanged fires on both the button being cleared and the one being set. Loading
         ' only on the checked one avoids loading twice. Instructions are refreshed on both.
         If rbCSTypeTDV.Checked Then
@@ -22,7 +22,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub rbCSType_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSTypeCS.CheckedChanged
+    Private Sub rbCSTypeCS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSTypeCS.CheckedChanged
         If rbCSTypeCS.Checked Then
             LoadValveInfo()
         End If
@@ -82,7 +82,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSFlow.TextChanged
+    Private Sub txtCSFlow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSFlow.TextChanged
         If Not IsNumeric(txtCSFlow.Text) And Not txtCSFlow.Text = "" Then
             If rbLanguageENG.Checked Then
                 MsgBox("Enter Numeric Characters")
@@ -120,7 +120,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub Label27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCVConvUNFeet.Click
+    Private Sub lblCVConvUNFeet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCVConvUNFeet.Click
 
     End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSHeadFeet.CheckedChanged
+    Private Sub rbCSHeadFeet_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSHeadFeet.CheckedChanged
         ' Fires for both check and uncheck of the feet button, so the Else branch handles the
         ' switch to inches. Example: 36 inches becomes "3.00" feet.
         If rbCSHEadFeet.Checked Then
@@ -495,11 +495,11 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSConvCMM.TextChanged
+    Private Sub txtCSConvCMM_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSConvCMM.TextChanged
 
     End Sub
 
-    Private Sub txtCSLiterHour_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSLiterSec.TextChanged
+    Private Sub txtCSLiterSec_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSLiterSec.TextChanged
 
     End Sub
 

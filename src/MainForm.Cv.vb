@@ -587,7 +587,7 @@ Partial Public Class MainForm
 #End Region
 
 
-    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frameUnits.Enter
+    Private Sub frameUnits_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles frameUnits.Enter
 
     End Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub checkLenTELHelp_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkLenTELHelp.CheckedChanged
+    Private Sub checkLenTELHelp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkLenTELHelp.CheckedChanged
         ' Reset to the narrow layout first, so every early exit below leaves the panel hidden. It
         ' widens only after both checks pass.
         TabControl1.Width = 706
@@ -88,7 +88,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub txtLenPipeSize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDPipeSize.TextChanged
+    Private Sub txtPDPipeSize_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDPipeSize.TextChanged
     End Sub
 
     Private Sub txtPDRun_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDRun.TextChanged
@@ -311,11 +311,11 @@ Partial Public Class MainForm
     Private Sub txtPipeVelocity_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPipeVelocity.TextChanged
     End Sub
 
-    Private Sub lblCSConvInches_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLanguageFrame.Enter
+    Private Sub lblLanguageFrame_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLanguageFrame.Enter
     End Sub
 
     'Sub deals with Pressure Drop User Interface Calculations
-    Private Sub txtPD1Qty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDReg90Qty.TextChanged
+    Private Sub txtPDReg90Qty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDReg90Qty.TextChanged
         If AdvancedNumericCheck(txtPDReg90Qty.Text, True, True) Then CalcTotalEquivLength()
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class MainForm
         If AdvancedNumericCheck(txtPDSwingQty.Text, True, True) Then CalcTotalEquivLength()
     End Sub
 
-    Private Sub TextBox19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp2.TextChanged
+    Private Sub txtPDComp2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp2.TextChanged
         If AdvancedNumericCheck(txtPDComp2.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 
@@ -442,7 +442,7 @@ Partial Public Class MainForm
         AddPipingComponent(cboxPDUnits4)
     End Sub
 
-    Private Sub TextBox18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp1.TextChanged
+    Private Sub txtPDComp1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp1.TextChanged
         If AdvancedNumericCheck(txtPDComp1.Text, False, True) Then CalcTotalEquivLength()
     End Sub
 

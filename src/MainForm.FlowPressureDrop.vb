@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub txtPipeFlow_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPipeFlow.TextChanged
+    Private Sub txtPipeFlow_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPipeFlow.TextChanged
         If IsNumeric(txtPipeFlow.Text) = False And txtPipeFlow.Text <> "" Then
             If rbLanguageENG.Checked = True Then
                 MsgBox("Enter Numeric Characters")

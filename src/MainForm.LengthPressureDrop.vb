@@ -159,7 +159,7 @@ Partial Public Class MainForm
 	Private Sub lblPDTotal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPDTotal.Click
 	End Sub
 
-	Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSInstructions.TextChanged
+	Private Sub txtCSInstructions_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCSInstructions.TextChanged
 	End Sub
 
 	Private Sub rbCSGaugeMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSGaugeMode.CheckedChanged

@@ -81,7 +81,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub TextBox22_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNPSHDimZ.TextChanged
+    Private Sub txtNPSHDimZ_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNPSHDimZ.TextChanged
         If AdvancedNumericCheck(txtNPSHDimZ.Text, False, False) Then
 
             ' Z is typed in the chosen units but stored in feet.
@@ -242,13 +242,13 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub TextBox5_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDPoppetQty.TextChanged
+    Private Sub txtPDPoppetQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDPoppetQty.TextChanged
         If AdvancedNumericCheck(txtPDPoppetQty.Text, True, True) Then
             CalcTotalEquivLength()
         End If
     End Sub
 
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDHingedFootQty.TextChanged
+    Private Sub txtPDHingedFootQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDHingedFootQty.TextChanged
         If AdvancedNumericCheck(txtPDHingedFootQty.Text, True, True) Then
             CalcTotalEquivLength()
         End If
@@ -267,7 +267,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDEntranceSharpQty.TextChanged
+    Private Sub txtPDEntranceSharpQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDEntranceSharpQty.TextChanged
         If AdvancedNumericCheck(txtPDEntranceSharpQty.Text, True, True) Then
             If Val(txtPDEntranceSharpQty.Text) > 1 Then
                 MsgBox("Value can't be greater than 1")
@@ -277,7 +277,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub TextBox10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDPipeExitQty.TextChanged
+    Private Sub txtPDPipeExitQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDPipeExitQty.TextChanged
         If AdvancedNumericCheck(txtPDPipeExitQty.Text, True, True) Then
             If Val(txtPDPipeExitQty.Text) > 1 Then
                 MsgBox("Value can't be greater than 1")
@@ -287,13 +287,13 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDLiftCheckQty.TextChanged
+    Private Sub txtPDLiftCheckQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDLiftCheckQty.TextChanged
         If AdvancedNumericCheck(txtPDLiftCheckQty.Text, True, True) Then
             CalcTotalEquivLength()
         End If
     End Sub
 
-    Private Sub TextBox14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp4.TextChanged
+    Private Sub txtPDComp4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPDComp4.TextChanged
         If AdvancedNumericCheck(txtPDComp4.Text, False, True) Then
             CalcTotalEquivLength()
         End If

@@ -625,7 +625,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub txtTLCuMetersHR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTLConvCMH.Click
+    Private Sub lblTLConvCMH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTLConvCMH.Click
 
     End Sub
 
@@ -680,7 +680,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub txtTLFlow_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTLFlow.TextChanged
+    Private Sub txtTLFlow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTLFlow.TextChanged
 
         ' Text that fails the check blanks every converted flow box, so no stale figures stay
         ' beside a bad entry. Valid text recalculates on each keystroke.

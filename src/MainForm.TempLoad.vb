@@ -240,7 +240,7 @@ ExitRunTempLoadCalc:
         End If
     End Sub
 
-    Private Sub TextBox5_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTLTon.TextChanged
+    Private Sub txtTLTon_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTLTon.TextChanged
 
     End Sub
 
@@ -248,7 +248,7 @@ ExitRunTempLoadCalc:
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         TabControl1.Width = 706
         LoadCSarray()

@@ -322,7 +322,7 @@ Partial Public Class MainForm
         End If
     End Function
 
-    Private Sub PictureBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picCVCv.Click
+    Private Sub picCVCv_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picCVCv.Click
 
 
         'what is going on here
@@ -481,11 +481,11 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPDLoss.Click
+    Private Sub lblPDLoss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPDLoss.Click
 
     End Sub
 
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPDLockLength.Click
+    Private Sub picPDLockLength_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPDLockLength.Click
         'so seems that locks have two jobs.. they can be set to unlocked or locked
         'when set to unlocked, they unlock.. and when locked, the first one clicked is the one that get's solved if the
         'length, loss, or total is locked.. so if the pipe has been locked and now, with the set locks open, click the Length
@@ -519,7 +519,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub picLockLoss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPDLockLoss.Click
+    Private Sub picPDLockLoss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPDLockLoss.Click
         ResetPDSolveFlags()
 
         If gPDLockLoss = 0 Then
