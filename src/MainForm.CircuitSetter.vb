@@ -171,7 +171,7 @@ Partial Public Class MainForm
     Private Sub rbCSHeadFeet_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbCSHeadFeet.CheckedChanged
         ' Fires for both check and uncheck of the feet button, so the Else branch handles the
         ' switch to inches. Example: 36 inches becomes "3.00" feet.
-        If rbCSHEadFeet.Checked Then
+        If rbCSHeadFeet.Checked Then
             gCSHeadUnits = "FEET"
             lblCSHeadUnits.Text = IIf(rbLanguageENG.Checked, "Feet", "Pies")
             txtCSHead.Text = ConvertInches_Feet(txtCSHead.Text, True, True)
@@ -234,22 +234,22 @@ Partial Public Class MainForm
                 If cvValue = i * gCSValues(tempIndex, 2, 3) + gCSValues(tempIndex, 2, 1) Then
                     'value found
                     txtCSCvValue.Text = gCSValues(tempIndex, 2, i + 4)
-                    gCSFindingCV = False
+                    gCSFindingCv = False
                     Exit Do
                 ElseIf gCSValues(tempIndex, 2, i) = -1 Or i > 17 Then
                     txtCSUserSetting.BackColor = Color.Red
                     txtCSCvValue.Text = ""
-                    gCSFindingCV = False
+                    gCSFindingCv = False
                     Exit Sub
                 ElseIf cvValue < gCSValues(tempIndex, 2, 1) Then
                     txtCSUserSetting.BackColor = Color.Red
                     txtCSCvValue.Text = ""
-                    gCSFindingCV = False
+                    gCSFindingCv = False
                     Exit Sub
                 ElseIf cvValue > gCSValues(tempIndex, 2, 2) Then
                     txtCSUserSetting.BackColor = Color.Red
                     txtCSCvValue.Text = ""
-                    gCSFindingCV = False
+                    gCSFindingCv = False
                     Exit Sub
                     'FOUND POINTER = I ONE STEP BACK
                 ElseIf cvValue < i * gCSValues(tempIndex, 2, 3) + gCSValues(tempIndex, 2, 1) Then
@@ -259,7 +259,7 @@ Partial Public Class MainForm
                     Sx2 = (CInt(i * gCSValues(tempIndex, 2, 3) + gCSValues(tempIndex, 2, 1)))
                     y = gCSValues(tempIndex, 2, i + 3)
                     y1 = gCSValues(tempIndex, 2, i + 4)
-                    txtCSCvValue.Text = Format(interpret(Sx1, y, Sx2, y1, cvValue), "#0.00")
+                    txtCSCvValue.Text = Format(Interpolate(Sx1, y, Sx2, y1, cvValue), "#0.00")
                     Exit Do
 
                 End If
@@ -345,7 +345,7 @@ Partial Public Class MainForm
 
             ' Arguments are in the opposite order to the gauge-mode call, so the table is read
             ' from Cv back to setting.
-            testvalue = interpret(y, Sx1, y1, Sx2, cvValue)
+            testvalue = Interpolate(y, Sx1, y1, Sx2, cvValue)
             txtCSUserSetting.Text = Format(testvalue, "#0.00")
 
         End If
@@ -433,9 +433,9 @@ Partial Public Class MainForm
     ''' Head mode converts meters or inches to feet, then feet to PSI. Example: 24 inches is taken
     ''' as 2 feet before the PSI step.
     ''' </summary>
-    Function UpdateCSPSILoss(ByVal textBoxValve)
+    Function UpdateCSPSILoss(ByVal textBoxValue)
         Dim tempValue
-        tempValue = Val(textBoxValve)
+        tempValue = Val(textBoxValue)
         If gCSHeadMode = "PRESSURE" Then
             If rbMetricUnits.Checked Then
                 tempValue = ConvertPSI_Bar(tempValue, False, False)
@@ -538,23 +538,23 @@ Partial Public Class MainForm
         format = New StringFormat(StringFormatFlags.LineLimit)
 
         '4- Tinh so ky tu trong mot trang
-        e.Graphics.MeasureString(Mid(Me.txtDocument.Text, f + 1), font, New SizeF(w, h), format, numchars, numlines)
+        e.Graphics.MeasureString(Mid(Me.txtDocument.Text, gPrintedChars + 1), font, New SizeF(w, h), format, numchars, numlines)
 
         '5 -Print Text
         Dim ActivTap As Integer = TabControl1.SelectedIndex
         Select Case ActivTap
             Case Is = 0
-                e.Graphics.DrawString(Mid(UCase(lblTLTempLoadRelationship.Text), f + 1), font, Brushes.Black, r, format)
+                e.Graphics.DrawString(Mid(UCase(lblTLTempLoadRelationship.Text), gPrintedChars + 1), font, Brushes.Black, r, format)
             Case Is = 1
-                e.Graphics.DrawString(Mid(UCase(lblCvTitle.Text), f + 1), font, Brushes.Black, r, format)
+                e.Graphics.DrawString(Mid(UCase(lblCvTitle.Text), gPrintedChars + 1), font, Brushes.Black, r, format)
             Case Is = 2
-                e.Graphics.DrawString(Mid(UCase(lblPipeTitle.Text), f + 1), font, Brushes.Black, r, format)
+                e.Graphics.DrawString(Mid(UCase(lblPipeTitle.Text), gPrintedChars + 1), font, Brushes.Black, r, format)
             Case Is = 3
-                e.Graphics.DrawString(Mid(UCase(TabControl1.TabPages(3).Text), f + 1), font, Brushes.Black, r, format)
+                e.Graphics.DrawString(Mid(UCase(TabControl1.TabPages(3).Text), gPrintedChars + 1), font, Brushes.Black, r, format)
             Case Is = 4
-                e.Graphics.DrawString(Mid(UCase(TabControl1.TabPages(4).Text), f + 1), font, Brushes.Black, r, format)
+                e.Graphics.DrawString(Mid(UCase(TabControl1.TabPages(4).Text), gPrintedChars + 1), font, Brushes.Black, r, format)
             Case Else
-                e.Graphics.DrawString(Mid(UCase("CIRCUIT SETTER/TDV CALCULATOR"), f + 1), font, Brushes.Black, r, format)
+                e.Graphics.DrawString(Mid(UCase("CIRCUIT SETTER/TDV CALCULATOR"), gPrintedChars + 1), font, Brushes.Black, r, format)
         End Select
 
 
@@ -562,14 +562,14 @@ Partial Public Class MainForm
         e.Graphics.DrawImage(gmemoryImage, 0, 150)
 
         '6- Cap nhap truong MoreData
-        f = f + numchars
+        gPrintedChars = gPrintedChars + numchars
         ' HasMorePages makes the print system call this handler again for the next page.
-        If f < txtDocument.Text.Length Then
+        If gPrintedChars < txtDocument.Text.Length Then
 
             e.HasMorePages = True
         Else
             e.HasMorePages = False
-            f = 0
+            gPrintedChars = 0
         End If
 
         font.Dispose()
@@ -582,12 +582,12 @@ Partial Public Class MainForm
 
     End Sub
     Public Sub LoadElevationBox()
-        Dim temp As Integer
-        temp = cboxElevation.SelectedIndex
+        Dim oldindex As Integer
+        oldindex = cboxElevation.SelectedIndex
 
         ' With no selection yet, index 0 ("Sea Level") is chosen.
-        If temp = -1 Then
-            temp = 0
+        If oldindex = -1 Then
+            oldindex = 0
         End If
         cboxElevation.Items.Clear()
         If rbLanguageENG.Checked Then
@@ -621,7 +621,7 @@ Partial Public Class MainForm
             lblNPSHEleUnits.Text = IIf(rbLanguageENG.Checked, "Meters", "Metros")
 
         End If
-        cboxElevation.SelectedIndex = temp
+        cboxElevation.SelectedIndex = oldindex
     End Sub
 
 

@@ -350,12 +350,12 @@ Partial Public Class MainForm
     ''' A lone "." returns False without a message, so a decimal can be typed. The integer test
     ''' rejects any period, even "2.0". With both flags set, a numeric entry can raise two messages.
     ''' </summary>
-    Public Function AdvancedNumericCheck(ByVal stringToCheck As String, ByVal IntergerCheck As Boolean, ByVal PositiveNumberCheck As Boolean) As Boolean
+    Public Function AdvancedNumericCheck(ByVal stringToCheck As String, ByVal IntegerCheck As Boolean, ByVal PositiveNumberCheck As Boolean) As Boolean
         AdvancedNumericCheck = True
         If IsNumeric(stringToCheck) = False And stringToCheck <> "" Then
             If stringToCheck = "." Then
                 AdvancedNumericCheck = False 'forget the period... until another value is entered
-            ElseIf IntergerCheck = True And InStr(stringToCheck, ".") > 0 Then 'if entry should be an integer and stringToCheck contains a period
+            ElseIf IntegerCheck = True And InStr(stringToCheck, ".") > 0 Then 'if entry should be an integer and stringToCheck contains a period
                 If rbLanguageENG.Checked = True Then
                     MsgBox("Must be an integer")
                 Else
@@ -379,7 +379,7 @@ Partial Public Class MainForm
             End If
         Else
             'Check for all non Double errors
-            If IntergerCheck = True And InStr(stringToCheck, ".") > 0 Then
+            If IntegerCheck = True And InStr(stringToCheck, ".") > 0 Then
                 If rbLanguageENG.Checked = True Then
                     MsgBox("Must be an integer")
                 Else

@@ -1,7 +1,7 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private f As Integer
+    Private gPrintedChars As Integer
 
     ''@summary Updates the valve correction factor based on the various properties and control valve specifications
     ''@param none
@@ -24,36 +24,36 @@ Partial Public Class MainForm
         ElseIf gFluidViscosity > 1.0 And gFluidViscosity < 10.0 Then
             ' Each band below interpolates on the line from its lower breakpoint to its upper
             ' one. For 5: 1 + 4 * -0.05 / 9 = 0.978.
-            cor_val = interpret(1, 1, 10, 0.95, gFluidViscosity)
+            cor_val = Interpolate(1, 1, 10, 0.95, gFluidViscosity)
         ElseIf gFluidViscosity = 15.0 Then
             cor_val = 0.9
         ElseIf gFluidViscosity > 10.0 And gFluidViscosity < 15.0 Then
             ' For 12 this gives 0.95 + 2 * -0.05 / 5 = 0.93.
-            cor_val = interpret(10, 0.95, 15, 0.9, gFluidViscosity)
+            cor_val = Interpolate(10, 0.95, 15, 0.9, gFluidViscosity)
         ElseIf gFluidViscosity = 25.0 Then
             cor_val = 0.85
         ElseIf gFluidViscosity > 15.0 And gFluidViscosity < 25.0 Then
-            cor_val = interpret(15, 0.9, 25, 0.85, gFluidViscosity)
+            cor_val = Interpolate(15, 0.9, 25, 0.85, gFluidViscosity)
         ElseIf gFluidViscosity = 35.0 Then
             cor_val = 0.8
         ElseIf gFluidViscosity > 25.0 And gFluidViscosity < 35.0 Then
-            cor_val = interpret(25, 0.85, 35, 0.8, gFluidViscosity)
+            cor_val = Interpolate(25, 0.85, 35, 0.8, gFluidViscosity)
         ElseIf gFluidViscosity = 60.0 Then
             cor_val = 0.75
         ElseIf gFluidViscosity > 35.0 And gFluidViscosity < 60.0 Then
-            cor_val = interpret(35, 0.8, 60, 0.75, gFluidViscosity)
+            cor_val = Interpolate(35, 0.8, 60, 0.75, gFluidViscosity)
         ElseIf gFluidViscosity = 100.0 Then
             cor_val = 0.7
         ElseIf gFluidViscosity > 60.0 And gFluidViscosity < 100.0 Then
-            cor_val = interpret(60, 0.75, 100, 0.7, gFluidViscosity)
+            cor_val = Interpolate(60, 0.75, 100, 0.7, gFluidViscosity)
         ElseIf gFluidViscosity = 200.0 Then
             cor_val = 0.65
         ElseIf gFluidViscosity > 100.0 And gFluidViscosity < 200.0 Then
-            cor_val = interpret(100, 0.7, 200, 0.65, gFluidViscosity)
+            cor_val = Interpolate(100, 0.7, 200, 0.65, gFluidViscosity)
         ElseIf gFluidViscosity = 500.0 Then
             cor_val = 0.6
         ElseIf gFluidViscosity > 200.0 And gFluidViscosity < 500.0 Then
-            cor_val = interpret(200, 0.65, 500, 0.6, gFluidViscosity)
+            cor_val = Interpolate(200, 0.65, 500, 0.6, gFluidViscosity)
         ElseIf gFluidViscosity > 500.0 Then
             ' Above the last breakpoint no factor is derived. txtCSViscosity is shown and the
             ' correction is 1, with no specific-gravity division.
@@ -402,8 +402,8 @@ Partial Public Class MainForm
             CalcEthGlyViscosity(tmpindex + 1, tmpVisc, tmpSG)
             ' x runs on the tenths scale: 35 gives 3.5, halfway between the index 3 and index 4
             ' results.
-            gSpecificGravity = interpret(tmpindex, gSpecificGravity, (tmpindex + 1), tmpSG, (gFluidConcentration / 10.0))
-            gFluidViscosity = interpret(tmpindex, gFluidViscosity, (tmpindex + 1), tmpVisc, (gFluidConcentration / 10.0))
+            gSpecificGravity = Interpolate(tmpindex, gSpecificGravity, (tmpindex + 1), tmpSG, (gFluidConcentration / 10.0))
+            gFluidViscosity = Interpolate(tmpindex, gFluidViscosity, (tmpindex + 1), tmpVisc, (gFluidConcentration / 10.0))
         End If
 
         ' This must follow the interpolation so that both inputs belong to the same concentration.
@@ -452,11 +452,11 @@ Partial Public Class MainForm
     Public Sub CalcEthGlyViscosity(Index As Integer, ByRef viscosity As Double, ByRef specificgravity As Double)
         Dim tmpindex As Integer = Index
         If Index = 0 Then
-            ' Index 0 uses closed forms instead of table rows. At 68, value4 is 11.565 and the
+            ' Index 0 uses closed forms instead of table rows. At 68, tempX is 11.565 and the
             ' viscosity expression gives about 1.005.
             specificgravity = (-0.01207762 * Math.Pow(gFluidTemperature, 1.27880883) + 0.04348821 * gFluidTemperature + 62.01795968) / 62.34414
-            Dim value4 As Double = (gFluidTemperature - 32.0) / 1.8 - 8.435
-            viscosity = 100.0 / (2.1482 * (value4 + Math.Pow((8078.4 + value4 * value4), 0.5)) - 120.0)
+            Dim tempX As Double = (gFluidTemperature - 32.0) / 1.8 - 8.435
+            viscosity = 100.0 / (2.1482 * (tempX + Math.Pow((8078.4 + tempX * tempX), 0.5)) - 120.0)
         Else
             ' Rows 1–10, columns 5–8 are cubic coefficients. Rows 1 and 7–10 give a value that
             ' needs division by 62.34414, while rows 2–6 give the ratio directly.
@@ -518,10 +518,10 @@ Partial Public Class MainForm
         Return (a * Math.Pow(t, 3)) + (b * Math.Pow(t, 2)) + (c * t) + d
     End Function
 
-    ''@summary Provides a method of extrapolating values
+    ''@summary Provides a method of interpolating values
     ''@param Interpolated value
-    ''@return value based on extrapolated variables
-    Private Function interpret(x1 As Object, x2 As Object, z1 As Object, z2 As Object, y1 As Object) As Object
+    ''@return value based on interpolated variables
+    Private Function Interpolate(x1 As Object, x2 As Object, z1 As Object, z2 As Object, y1 As Object) As Object
         ' This is a line through (x1, x2) and (z1, z2), evaluated at y1: x2 + (y1 - x1) * (z2 -
         ' x2) / (z1 - x1). z1 must differ from x1. The arguments are Object, so the arithmetic is
         ' late bound.

@@ -50,9 +50,9 @@ Partial Public Class MainForm
     End Sub
 
     Public Sub SetFluidBoxValues()
-        Dim lCurrentSeleection As Integer
+        Dim lCurrentSelection As Integer
 
-        lCurrentSeleection = cboxFluidType.SelectedIndex
+        lCurrentSelection = cboxFluidType.SelectedIndex
 
         ' The fluid type handler maps by index, not by text, so gFluidCode stays in English for
         ' either language; items must keep this order.
@@ -71,7 +71,7 @@ Partial Public Class MainForm
         End If
 
         ' Restores the earlier choice after the list is rebuilt in the other language.
-        cboxFluidType.SelectedIndex = lCurrentSeleection
+        cboxFluidType.SelectedIndex = lCurrentSelection
     End Sub
 
     ''' <summary>

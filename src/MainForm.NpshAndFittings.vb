@@ -26,7 +26,7 @@ Partial Public Class MainForm
         '============================================
         'Convert pressures into feet
         '============================================
-        dblAtmPressure = ConvertFeet_PSI(gAtomPressure(cboxElevation.SelectedIndex + 1), False, False)
+        dblAtmPressure = ConvertFeet_PSI(gAtmPressure(cboxElevation.SelectedIndex + 1), False, False)
         ' Like the atmospheric term above, vapor pressure is turned into feet so every term of the
         ' NPSH sum is in feet of head. The elevation table is read at SelectedIndex + 1 because
         ' its rows start at 1.
@@ -44,9 +44,9 @@ Partial Public Class MainForm
         ElseIf rbNPSHClosedNear.Checked Then
             ' The closed layouts add the point A pressure, which txtNPSHPointA_TextChanged has
             ' already converted to feet.
-            gNPSH = dblAtmPressure + gNPSHPressreA - gElevDelta - gTotalDrop - dblVaporPressure + dblVelocityHead
+            gNPSH = dblAtmPressure + gNPSHPressureA - gElevDelta - gTotalDrop - dblVaporPressure + dblVelocityHead
         ElseIf rbNPSHClosedTop.Checked Then
-            gNPSH = dblAtmPressure + gNPSHPressreA + gElevDelta - gTotalDrop - dblVaporPressure + dblVelocityHead
+            gNPSH = dblAtmPressure + gNPSHPressureA + gElevDelta - gTotalDrop - dblVaporPressure + dblVelocityHead
         Else
             ' With no layout chosen the result is 0, which the check below shows in red.
             gNPSH = 0
@@ -56,7 +56,7 @@ Partial Public Class MainForm
         '============================================
         'Warn user if flash may be occuring
         '============================================
-        If dblVaporPressure > (dblAtmPressure + gNPSHPressreA) * 1.0000001 Then
+        If dblVaporPressure > (dblAtmPressure + gNPSHPressureA) * 1.0000001 Then
             ' Shown when vapor pressure exceeds the atmosphere plus point A pressure. The
             ' 1.0000001 factor keeps exactly equal values from raising the warning.
             txtNPSHFlash.Visible = True
@@ -456,12 +456,12 @@ Partial Public Class MainForm
         If AdvancedNumericCheck(txtNPSHPointA.Text, False, True) = True Then
 
             If rbEnglishUnits.Checked Then
-                gNPSHPressreA = Val(txtNPSHPointA.Text)
+                gNPSHPressureA = Val(txtNPSHPointA.Text)
             Else
-                gNPSHPressreA = ConvertPSI_Bar(txtNPSHPointA.Text, False, False)
+                gNPSHPressureA = ConvertPSI_Bar(txtNPSHPointA.Text, False, False)
             End If
 
-            gNPSHPressreA = ConvertFeet_PSI(gNPSHPressreA, False, False)
+            gNPSHPressureA = ConvertFeet_PSI(gNPSHPressureA, False, False)
 
             CalcNPSH()
         End If
@@ -473,27 +473,27 @@ Partial Public Class MainForm
         ' This copies screen pixels, not a render of the controls. The tab must be visible and
         ' uncovered, or whatever lies over it gets printed.
         Dim mygraphics As Graphics = Me.CreateGraphics
-        Dim myRectX, myRectY As Object
-        Dim thisSOLEWidth As System.Drawing.Size
+        Dim formX, formY As Object
+        Dim tabSize As System.Drawing.Size
         Dim actualgraphic As Graphics
 
-        myRectX = Me.Location.X
-        myRectY = Me.Location.Y
+        formX = Me.Location.X
+        formY = Me.Location.Y
 
-        thisSOLEWidth = Me.TabControl1.Size
+        tabSize = Me.TabControl1.Size
 
-        Dim myRect As System.Drawing.Size = Me.MenuStrip1.Size
+        Dim menuSize As System.Drawing.Size = Me.MenuStrip1.Size
 
         If gmemoryImage IsNot Nothing Then gmemoryImage.Dispose()
-        gmemoryImage = New Bitmap(thisSOLEWidth.Width, thisSOLEWidth.Height, mygraphics)
+        gmemoryImage = New Bitmap(tabSize.Width, tabSize.Height, mygraphics)
 
         actualgraphic = Graphics.FromImage(gmemoryImage)
 
         ' Starting from the form's outer corner, the +5 and +25 steps together with the menu
         ' height move past the border, the title bar and the menu strip to the tab control.
-        actualgraphic.CopyFromScreen(TabControl1.Left + myRectX + 5,
-                                     TabControl1.Top + myRectY + myRect.Height + 25,
-                                     0, 0, thisSOLEWidth)
+        actualgraphic.CopyFromScreen(TabControl1.Left + formX + 5,
+                                     TabControl1.Top + formY + menuSize.Height + 25,
+                                     0, 0, tabSize)
         actualgraphic.Dispose()
         mygraphics.Dispose()
 

@@ -612,15 +612,15 @@ Partial Public Class MainForm
         '   = 11.8               6000         -4.4      -7000
         '   = 11                7000         -5.8      -8000
         '   = 10.2              8000         -6.7      -9000'
-        gAtomPressure(1) = 14.7 '0 
-        gAtomPressure(2) = 14.2 '1000
-        gAtomPressure(3) = 13.7 '2000
-        gAtomPressure(4) = 13.2 '3000
-        gAtomPressure(5) = 12.7 '4000
-        gAtomPressure(6) = 12.2 '5000
-        gAtomPressure(7) = 11.8 '6000
-        gAtomPressure(8) = 11 '7000
-        gAtomPressure(9) = 10.2 '8000
+        gAtmPressure(1) = 14.7 '0 
+        gAtmPressure(2) = 14.2 '1000
+        gAtmPressure(3) = 13.7 '2000
+        gAtmPressure(4) = 13.2 '3000
+        gAtmPressure(5) = 12.7 '4000
+        gAtmPressure(6) = 12.2 '5000
+        gAtmPressure(7) = 11.8 '6000
+        gAtmPressure(8) = 11 '7000
+        gAtmPressure(9) = 10.2 '8000
         '========================================================================================================================================================
 
     End Sub

@@ -44,7 +44,7 @@ Partial Public Class MainForm
 	
 	Dim gKValue(15, 19) As Single ' K Values for 180 and 90 Deg Elbows (First Coordinate = materials) (Second Coordinate = pipe sizes)
 	
-	Dim gAtomPressure(9) As Single
+	Dim gAtmPressure(9) As Single
 #Region "Windows Form Designer generated code"
 	Public Sub New()
 		MyBase.New()

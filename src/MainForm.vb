@@ -630,5 +630,5 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Starts at 0 until Point A pressure is entered or worked out.
     ''' </summary>
-    Private gNPSHPressreA As Double
+    Private gNPSHPressureA As Double
 End Class
