@@ -213,7 +213,6 @@ Partial Public Class MainForm
 
         Dim y As Double
         Dim y1 As Double
-        Dim testvalue As Double
         Dim cvValue As Double
         Dim maxCV As Double
         Dim Sx1 As Integer
@@ -266,7 +265,7 @@ Partial Public Class MainForm
                 i = i + 1
             Loop
 
-            If Val(txtCSCvValue.Text) > 0 And Val(gCSActualPSILoss) > 0 Then
+            If Val(txtCSCvValue.Text) > 0 And gCSActualPSILoss > 0 Then
                 ' Same as Cv * sqrt(psi) * correction. Example: Cv 4 at 4 psi with correction 1
                 ' gives 8.00 flow.
                 gCSActualFlow = Math.Sqrt(gCSActualPSILoss * (Val(txtCSCvValue.Text) ^ 2)) * gCSCorrection
@@ -277,7 +276,7 @@ Partial Public Class MainForm
 
             ' Leaves only when both the Cv box and the loss are zero. Otherwise it goes on to
             ' derive Cv from flow and loss.
-            If Val(txtCSCvValue.Text) = 0 And Val(gCSActualPSILoss) = 0 Then
+            If Val(txtCSCvValue.Text) = 0 And gCSActualPSILoss = 0 Then
                 gCSFindingCv = False
                 Exit Sub
             End If
@@ -345,8 +344,7 @@ Partial Public Class MainForm
 
             ' Arguments are in the opposite order to the gauge-mode call, so the table is read
             ' from Cv back to setting.
-            testvalue = Interpolate(y, Sx1, y1, Sx2, cvValue)
-            txtCSUserSetting.Text = Format(testvalue, "#0.00")
+            txtCSUserSetting.Text = Format(Interpolate(y, Sx1, y1, Sx2, cvValue), "#0.00")
 
         End If
         ' Every conversion box is derived from gCSActualFlow, which the conversion calls treat as
@@ -506,7 +504,6 @@ Partial Public Class MainForm
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         Dim font As New Font("Microsoft Sans Serif", 18)
-        Dim font2 As New Font("Microsoft Sans Serif", 11)
         Dim h, w As Integer
         Dim numchars, numlines As Integer
         Dim format As StringFormat
@@ -541,8 +538,7 @@ Partial Public Class MainForm
         e.Graphics.MeasureString(Mid(Me.txtDocument.Text, gPrintedChars + 1), font, New SizeF(w, h), format, numchars, numlines)
 
         '5 -Print Text
-        Dim ActivTap As Integer = TabControl1.SelectedIndex
-        Select Case ActivTap
+        Select Case TabControl1.SelectedIndex
             Case Is = 0
                 e.Graphics.DrawString(Mid(UCase(lblTLTempLoadRelationship.Text), gPrintedChars + 1), font, Brushes.Black, r, format)
             Case Is = 1
@@ -573,7 +569,6 @@ Partial Public Class MainForm
         End If
 
         font.Dispose()
-        font2.Dispose()
         format.Dispose()
     End Sub
 

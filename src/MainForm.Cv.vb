@@ -551,8 +551,6 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub rbPressure_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPressure.CheckedChanged
-        Dim KNHeadValue As Double = Val(Replace(txtCVKNHead.Text, ",", ""))
-        Dim UNHeadValue As Double = Val(Replace(txtCVUNHead.Text, ",", ""))
         ' CheckedChanged fires both when the button is checked and when it is cleared. The
         ' gCVHeadMode test makes each change convert the text once.
         If rbPressure.Checked Then

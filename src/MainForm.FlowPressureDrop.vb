@@ -202,7 +202,7 @@ Partial Public Class MainForm
             hf = f0 * (L / D) * (gPipeVelocity ^ 2 / (2 * g))
 
             ' Above 500 the loss shows as out of range, and gFriction keeps its earlier value.
-            If Val(hf) < 500 Then
+            If hf < 500 Then
                 txtPipeLoss.Text = Format(hf, "#0.00")
                 gFriction = hf
             Else
@@ -276,13 +276,11 @@ Partial Public Class MainForm
 
     Sub UpdatePipeCost()
         Dim kWh, HP, mU, kWhCost, nU, Hrs, over100 As Double
-        Dim L As Double ' length of pipe
 
         If gFlowRate > 0 Then
             'calculates the cost to operate piping.
             If Val(txtPipeLength.Text) > 0 Then
-                L = Val(Replace(txtPipeLength.Text, ",", ""))
-                gPipeTEL = L
+                gPipeTEL = Val(Replace(txtPipeLength.Text, ",", ""))
                 If gUnits = "METRIC" Then gPipeTEL = ConvertFeet_Meters(gPipeTEL, False, False)
 
 

@@ -300,7 +300,6 @@ Partial Public Class MainForm
     End Sub
 
     Sub LoadPDPumpSD()
-        Dim NumSDItems As Integer
         Dim SDToSelect As Integer
         Dim sTemp As String
 
@@ -321,7 +320,6 @@ Partial Public Class MainForm
 
             sTemp = gSDSize(Me.cboxPipeSize.SelectedIndex + 1, 1)
             Me.cboxPDPumpSD.Items.Add(sTemp)
-            NumSDItems = NumSDItems + 1
             ' Item positions are fixed here: 0 is the "none" entry and the first diffuser is
             ' always at 1. The second and third are added only when their gSDValues entry is above
             ' zero.
@@ -333,7 +331,6 @@ Partial Public Class MainForm
 
                 sTemp = gSDSize(Me.cboxPipeSize.SelectedIndex + 1, 2)
                 Me.cboxPDPumpSD.Items.Add(sTemp)
-                NumSDItems = NumSDItems + 1
                 If gPDSDSelected = sTemp Then
                     SDToSelect = 2
                 End If
@@ -344,7 +341,6 @@ Partial Public Class MainForm
 
                 sTemp = gSDSize(Me.cboxPipeSize.SelectedIndex + 1, 3)
                 Me.cboxPDPumpSD.Items.Add(sTemp)
-                NumSDItems = NumSDItems + 1
                 If gPDSDSelected = sTemp Then
                     SDToSelect = 3
                 End If

@@ -179,15 +179,15 @@ Partial Public Class MainForm
 
             ' 12,000 BTU/hr equals one ton. For example, a load of 60 gives 60,000 BTU/hr and 5.00
             ' tons.
-            txtTLTon.Text = Format((Val(Load) * 1000 / 12000), "#0.00")
-            txtTLBTUHR.Text = Format((Val(Load) * 1000), "#,##0")
+            txtTLTon.Text = Format((Load * 1000 / 12000), "#0.00")
+            txtTLBTUHR.Text = Format((Load * 1000), "#,##0")
             txtTLKw.Text = ConvertMBH_KW(Load, True, True)
 
             If Val(txtTLFlow.Text) > 0 Then
 
                 ' This divides by the ton value as formatted to two decimals, not the unrounded
                 ' one.
-                txtTLGPMTon.Text = Format((Val(gFlowRate) / Val(txtTLTon.Text)), "#0.00")
+                txtTLGPMTon.Text = Format((gFlowRate / Val(txtTLTon.Text)), "#0.00")
             Else
                 txtTLGPMTon.Text = 0
             End If
@@ -288,7 +288,6 @@ ExitRunTempLoadCalc:
 
         LoadElevationBox()
 
-        Dim VerString As String = ""
         ' This appends major and minor only; for example, version 2.3 gives " V2.3".
         Me.Text = Me.Text & " V" & My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor.ToString
 
