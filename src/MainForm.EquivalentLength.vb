@@ -289,8 +289,8 @@ Partial Public Class MainForm
         If gPDSDSelected <> "" And InStr(cboxPDPumpSD.Text, "No") = 0 Then
             ' Every gSDSize cell equal to the selected name adds its value, so duplicate names in
             ' the table add more than once.
-            For ns = 6 To 13                    'For each Component in the Spray Dryer Chart (6 to 13)
-                For i = 1 To 3                  'For each SUB Component in the Spray Dryer Chart (1 to a/b/c)
+            For ns = 6 To 13                    'For each Component in the Suction Diffuser Chart (6 to 13)
+                For i = 1 To 3                  'For each SUB Component in the Suction Diffuser Chart (1 to a/b/c)
                     If gPDSDSelected = gSDSize(ns, i) Then
                         tempTEL = tempTEL + DetermineTEL(gSDValues(ns, i), 1)
                     End If

@@ -15,34 +15,34 @@ Partial Public Class MainForm
 	''' VB bounds are inclusive upper indices, so this table holds 11 by 16 entries, and the same
 	''' holds for every array below.
 	''' </summary>
-	Dim gPGValues(10, 15) As Double ' Pressure Gradient Curve (First Coordinate = 0 at Saturation Pressure, = 1 at 100 psig) (Second Coordinate = 0 to 15 values of Tc)
-    Dim gEGValues(38, 12) As Double ' HME Equivalent Length (First Coordinate = 0 to 38 values) (Second Coordinate = 0 to 12 values of Tc)
-	Dim gPipeDia(3, 23) As Double ' Dia in Inches (First Coordinate = 0 to 3 values ResGas/ResLiquid/CondLiq/CondGas) (Second Coordinate = 0 to 23 values of Pipe Sizes)
-	Dim gPipeArea(3, 23) As Double ' Area in Sq Ft (First Coordinate = 0 to 3 values ResGas/ResLiquid/CondLiq/CondGas) (Second Coordinate = 0 to 23 values of Pipe Sizes)
-	Dim gPipeFlowMax(23) As Double ' Max Mass Flow for WV Restriction <16> (First Coordinate = 0 to 23 values of Pipe Sizes)
-	Dim gPipeAshraeMax(3, 2, 9) As Double ' Ashrae Max Velocities (First Coordinate = 0 to 3 values ResGas/ResLiquid/CondLiq) (Second Coordinate = 0 to 2 values Res/Cond) (Third Coordinate = 0 to 9 values Pressure = 150 to 700 in 50 increments)
+	Dim gPGValues(10, 15) As Double ' Propylene Glycol Coefficients (First Coordinate = 1 to 10 for 10% to 100% concentration) (Second Coordinate = 1 to 14 coefficients; 5 to 8 specific gravity, 9 to 12 viscosity)
+    Dim gEGValues(38, 12) As Double ' Ethylene Glycol Coefficients (First Coordinate = 1 to 10 specific gravity by concentration, 11 to 38 viscosity curves) (Second Coordinate = 1 to 12 coefficients)
+	Dim gPipeDia(3, 23) As Double ' Inside Dia in Feet (First Coordinate = 1 to 3 pipe materials: Steel, Type L Copper, PVC/CPVC) (Second Coordinate = 1 to 23 values of Pipe Sizes)
+	Dim gPipeArea(3, 23) As Double ' Area in Sq Ft (First Coordinate = 1 to 3 pipe materials: Steel, Type L Copper, PVC/CPVC) (Second Coordinate = 1 to 23 values of Pipe Sizes)
+	Dim gPipeFlowMax(23) As Double ' Max Flow in GPM (First Coordinate = 1 to 23 values of Pipe Sizes)
+	Dim gPipeAshraeMax(3, 2, 9) As Double ' Ashrae 90.1 Max Rates (First Coordinate = 1 to 3 bands of Hours of Operation) (Second Coordinate = 1 Other, 2 Variable Flow Operation) (Third Coordinate = 1 to 8 GPM for 2-1/2 to 12 in, 9 Velocity in fps above 12 in)
 	
 	''' <summary>
-	''' Index i names the spring whose values sit at gCSValues(i, *), so both arrays must keep the
+	''' Index i names the valve whose values sit at gCSValues(i, *), so both arrays must keep the
 	''' same first bound.
 	''' </summary>
-	Dim gCSSize(42) As String ' Compression Spring Sizes (First Coordinate = 0 to 42 values)
-	Dim gCSValues(42, 2, 18) As Double ' Compression Spring Values (First Coordinate = 0 to 42 values of Size) (Second Coordinate = 0 to 2 for values (WC, Wv)) (Third Coordinate = 0 to 18 values)
+	Dim gCSSize(42) As String ' Circuit Setter and Triple Duty Valve Sizes (First Coordinate = 1 to 42 values)
+	Dim gCSValues(42, 2, 18) As Double ' Valve Values (First Coordinate = 1 to 42 values of Size) (Second Coordinate = 1 Pre-Set, 2 Gauge mode) (Third Coordinate = 1 lowest setting, 2 highest setting, 3 step, 4 to 18 Cv at each setting)
 	
 	''' <summary>
 	''' Size strings and values pair by identical indices, as do the reducer and increaser arrays
 	''' below.
 	''' </summary>
-	Dim gSDSize(13, 3) As String ' Diaphragm Values Sizes (First Coordinate = 0 to 13 values) (Second Coordinate = 0 to 3 different sizes of 2000#, 4000#, 6000#, 8000#)
-	Dim gSDValues(13, 3) As Double ' Diaphragm Values (First Coordinate = 0 to 13 values) (Second Coordinate = 0 to 3 different sizes of 2000#, 4000#, 6000#, 8000#)
+	Dim gSDSize(13, 3) As String ' Pump Suction Diffuser Sizes (First Coordinate = 1 to 13 values of Pipe Sizes) (Second Coordinate = 1 to 3 diffusers for that pipe size)
+	Dim gSDValues(13, 3) As Double ' Pump Suction Diffuser Cv Values (First Coordinate = 1 to 13 values of Pipe Sizes) (Second Coordinate = 1 to 3 diffusers for that pipe size)
 	
-	Dim gReducer(19, 5) As String ' Reducer Fitting Sizes (First Coordinate = 0 to 19 values) (Second Coordinate = 0 to 5 different increments of 0.5, 1, 1.5, 2, 2.5, and 3)
-	Dim gReducerValue(19, 5) As Double ' Reducer Fitting Values (First Coordinate = 0 to 19 values) (Second Coordinate = 0 to 5 different increments of 0.5, 1, 1.5, 2, 2.5, and 3)
+	Dim gReducer(19, 5) As String ' Reducer Fitting Sizes (First Coordinate = 1 to 19 values of Pipe Sizes) (Second Coordinate = 1 to 5 pipe sizes smaller)
+	Dim gReducerValue(19, 5) As Double ' Reducer Fitting Values (First Coordinate = 1 to 19 values of Pipe Sizes) (Second Coordinate = 1 to 5 pipe sizes smaller)
 	
-	Dim gIncreaser(19, 5) As String ' Increaser Fitting Sizes (First Coordinate = 0 to 19 values) (Second Coordinate = 0 to 5 different increments of 0.5, 1, 1.5, 2, 2.5, and 3)
-	Dim gIncreaserValue(19, 5) As Double ' Increaser Fitting Values (First Coordinate = 0 to 19 values) (Second Coordinate = 0 to 5 different increments of 0.5, 1, 1.5, 2, 2.5, and 3)
+	Dim gIncreaser(19, 5) As String ' Increaser Fitting Sizes (First Coordinate = 1 to 19 values of Pipe Sizes) (Second Coordinate = 1 to 5 pipe sizes larger)
+	Dim gIncreaserValue(19, 5) As Double ' Increaser Fitting Values (First Coordinate = 1 to 19 values of Pipe Sizes) (Second Coordinate = 1 to 5 pipe sizes larger)
 	
-	Dim gKValue(15, 19) As Single ' K Values for 180 and 90 Deg Elbows (First Coordinate = materials) (Second Coordinate = pipe sizes)
+	Dim gKValue(15, 19) As Single ' K Values for Fittings and Valves (First Coordinate = 1 to 15 fitting types) (Second Coordinate = pipe sizes)
 	
 	Dim gAtmPressure(9) As Single
 #Region "Windows Form Designer generated code"

@@ -6,29 +6,29 @@ Imports System.Math
 Partial Public Class MainForm
     Inherits Form
 
-#Region "Constant Flow (CF) SPRINKLER FUNCTIONS"
+#Region "Valve and Fitting Tables"
 
     ''' <summary>
     ''' Fills the startup reference tables by plain assignment. Nothing is cleared first, so any
     ''' slot not named here keeps whatever it held before, and calling this again rewrites the same
     ''' slots with the same values. gCSValues is indexed as (entry, set, field). The entry number
-    ''' matches the gCSSize label index. The set is 1 or 2, one per coefficient set. Fields 1 to 3
-    ''' hold the pipe size, C value and exponent. From field 4 on come the discharge values Q1, Q2
-    ''' and so on, ended by a -1.
+    ''' matches the gCSSize label index. Set 1 serves the Pre-Set mode and set 2 the Gauge mode.
+    ''' Fields 1 to 3 hold the lowest setting, the highest setting and the step between settings.
+    ''' From field 4 on come the discharge values Q1, Q2 and so on, one per setting, ended by a -1.
     ''' </summary>
     Public Sub LoadCSarray()
         ' Entries start at index 1, not 0. gCSSize(n) is the label for the rows at gCSValues(n,
         ' set, field), so inserting or removing an entry shifts every later index in both arrays
         ' together.
         gCSSize(1) = "1/2S CB"
-        ' The pipe size field is 0 in every entry from 1 to 11. It is 10 in entries 12 to 33 and
+        ' The lowest setting is 0 in every entry from 1 to 11. It is 10 in entries 12 to 33 and
         ' 20 in entries 34 to 42. Both sets of an entry always carry the same value here.
-        gCSValues(1, 1, 1) = 0 '1. PIPE SIZE
-        ' The C value is 40 in the two entries labelled "1/2S CB" and "1/2 CB". It is 50 in the
-        ' other entries from 2 to 11, and 100 in every entry from 12 on.
-        gCSValues(1, 1, 2) = 40 '2. C VALUE
-        ' The exponent is 4 in entries 1 to 11 and 10 in entries 12 to 42, matching in both sets.
-        gCSValues(1, 1, 3) = 4 '3. EXPONENT
+        gCSValues(1, 1, 1) = 0 '1. LOWEST SETTING
+        ' The highest setting is 40 in the two entries labelled "1/2S CB" and "1/2 CB". It is 50
+        ' in the other entries from 2 to 11, and 100 in every entry from 12 on.
+        gCSValues(1, 1, 2) = 40 '2. HIGHEST SETTING
+        ' The step is 4 in entries 1 to 11 and 10 in entries 12 to 42, matching in both sets.
+        gCSValues(1, 1, 3) = 4 '3. SETTING STEP
         ' Discharge Qn sits at field n + 3, so Q1 is field 4 and Q11 is field 14. In entries 1 to
         ' 11, Q1 is the largest value in its row.
         gCSValues(1, 1, 4) = 1.95 '4. DISCHARGE "Ql"
@@ -46,12 +46,12 @@ Partial Public Class MainForm
         ' so the marker cannot be mistaken for data. A reader that counts from field 4 up to the
         ' marker gets the number of values: here 15 - 4 = 11, Q1 to Q11.
         gCSValues(1, 1, 15) = -1
-        ' Set 2 keeps the same pipe size, C value and exponent as set 1, but its own discharge
-        ' list. For this entry every set 2 value is below its set 1 partner, for example Q1 is
-        ' 1.75 against 1.95.
-        gCSValues(1, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(1, 2, 2) = 40 '2. C VALUE
-        gCSValues(1, 2, 3) = 4 '3. EXPONENT
+        ' Set 2 keeps the same lowest setting, highest setting and step as set 1, but its own
+        ' discharge list. For this entry every set 2 value is below its set 1 partner, for
+        ' example Q1 is 1.75 against 1.95.
+        gCSValues(1, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(1, 2, 2) = 40 '2. HIGHEST SETTING
+        gCSValues(1, 2, 3) = 4 '3. SETTING STEP
         gCSValues(1, 2, 4) = 1.75 '4. DISCHARGE "Ql"
         gCSValues(1, 2, 5) = 1.62 '5. DISCHARGE "Q2"
         gCSValues(1, 2, 6) = 1.46 '6. DISCHARGE "Q3"
@@ -68,9 +68,9 @@ Partial Public Class MainForm
         ' lengths therefore differ between entries, and the third dimension of gCSValues has to
         ' reach at least 18.
         gCSSize(2) = "3/4S CB"
-        gCSValues(2, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(2, 1, 2) = 50 '2. C VALUE
-        gCSValues(2, 1, 3) = 4 '3. EXPONENT
+        gCSValues(2, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(2, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(2, 1, 3) = 4 '3. SETTING STEP
         gCSValues(2, 1, 4) = 4.15 '4. DISCHARGE "Ql"
         gCSValues(2, 1, 5) = 3.95 '5. DISCHARGE "Q2"
         gCSValues(2, 1, 6) = 3.6 '6. DISCHARGE "Q3"
@@ -87,9 +87,9 @@ Partial Public Class MainForm
         gCSValues(2, 1, 17) = 0.44 '17. DISCHARGE "Q14"
         ' The marker at field 18 gives 18 - 4 = 14 values, Q1 to Q14.
         gCSValues(2, 1, 18) = -1
-        gCSValues(2, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(2, 2, 2) = 50 '2. C VALUE
-        gCSValues(2, 2, 3) = 4 '3. EXPONENT
+        gCSValues(2, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(2, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(2, 2, 3) = 4 '3. SETTING STEP
         gCSValues(2, 2, 4) = 3.4 '4. DISCHARGE "Ql"
         gCSValues(2, 2, 5) = 3.21 '5. DISCHARGE "Q2"
         gCSValues(2, 2, 6) = 3.0 '6. DISCHARGE "Q3"
@@ -107,12 +107,12 @@ Partial Public Class MainForm
         ' The set 2 list has the same length as the set 1 list. In every entry the marker sits at
         ' the same field in both sets.
         gCSValues(2, 2, 18) = -1
-        ' Like entry 1, this entry has a C value of 40 and 11 discharge values, with its marker at
-        ' field 15.
+        ' Like entry 1, this entry has a highest setting of 40 and 11 discharge values, with its
+        ' marker at field 15.
         gCSSize(3) = "1/2 CB"
-        gCSValues(3, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(3, 1, 2) = 40 '2. C VALUE
-        gCSValues(3, 1, 3) = 4 '3. EXPONENT
+        gCSValues(3, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(3, 1, 2) = 40 '2. HIGHEST SETTING
+        gCSValues(3, 1, 3) = 4 '3. SETTING STEP
         gCSValues(3, 1, 4) = 1.7 '4. DISCHARGE "Ql"
         gCSValues(3, 1, 5) = 1.39 '5. DISCHARGE "Q2"
         gCSValues(3, 1, 6) = 1.15 '6. DISCHARGE "Q3"
@@ -127,9 +127,9 @@ Partial Public Class MainForm
         ' With 11 values the marker is at field 15. Any field past it in this row is not assigned
         ' here.
         gCSValues(3, 1, 15) = -1
-        gCSValues(3, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(3, 2, 2) = 40 '2. C VALUE
-        gCSValues(3, 2, 3) = 4 '3. EXPONENT
+        gCSValues(3, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(3, 2, 2) = 40 '2. HIGHEST SETTING
+        gCSValues(3, 2, 3) = 4 '3. SETTING STEP
         gCSValues(3, 2, 4) = 1.52 '4. DISCHARGE "Ql"
         gCSValues(3, 2, 5) = 1.24 '5. DISCHARGE "Q2"
         gCSValues(3, 2, 6) = 1.03 '6. DISCHARGE "Q3"
@@ -145,9 +145,9 @@ Partial Public Class MainForm
         ' This entry and every later one up to "4 CB" have 14 discharge values with the marker at
         ' field 18.
         gCSSize(4) = "3/4 CB"
-        gCSValues(4, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(4, 1, 2) = 50 '2. C VALUE
-        gCSValues(4, 1, 3) = 4 '3. EXPONENT
+        gCSValues(4, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(4, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(4, 1, 3) = 4 '3. SETTING STEP
         gCSValues(4, 1, 4) = 3.13 '4. DISCHARGE "Ql"
         gCSValues(4, 1, 5) = 2.75 '5. DISCHARGE "Q2"
         gCSValues(4, 1, 6) = 2.32 '6. DISCHARGE "Q3"
@@ -163,9 +163,9 @@ Partial Public Class MainForm
         gCSValues(4, 1, 16) = 0.245 '16. DISCHARGE "Q13"
         gCSValues(4, 1, 17) = 0.18 '17. DISCHARGE "Q14"
         gCSValues(4, 1, 18) = -1
-        gCSValues(4, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(4, 2, 2) = 50 '2. C VALUE
-        gCSValues(4, 2, 3) = 4 '3. EXPONENT
+        gCSValues(4, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(4, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(4, 2, 3) = 4 '3. SETTING STEP
         gCSValues(4, 2, 4) = 2.75 '4. DISCHARGE "Ql"
         gCSValues(4, 2, 5) = 2.5 '5. DISCHARGE "Q2"
         gCSValues(4, 2, 6) = 2.2 '6. DISCHARGE "Q3"
@@ -184,9 +184,9 @@ Partial Public Class MainForm
         ' The header fields are 0, 50 and 4, the same as entries 2 and 4. Only the discharge lists
         ' tell these entries apart.
         gCSSize(5) = "1 CB"
-        gCSValues(5, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(5, 1, 2) = 50 '2. C VALUE
-        gCSValues(5, 1, 3) = 4 '3. EXPONENT
+        gCSValues(5, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(5, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(5, 1, 3) = 4 '3. SETTING STEP
         gCSValues(5, 1, 4) = 6.4 '4. DISCHARGE "Ql"
         gCSValues(5, 1, 5) = 5.6 '5. DISCHARGE "Q2"
         gCSValues(5, 1, 6) = 4.75 '6. DISCHARGE "Q3"
@@ -202,9 +202,9 @@ Partial Public Class MainForm
         gCSValues(5, 1, 16) = 0.585 '16. DISCHARGE "Q13"
         gCSValues(5, 1, 17) = 0.46 '17. DISCHARGE "Q14"
         gCSValues(5, 1, 18) = -1
-        gCSValues(5, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(5, 2, 2) = 50 '2. C VALUE
-        gCSValues(5, 2, 3) = 4 '3. EXPONENT
+        gCSValues(5, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(5, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(5, 2, 3) = 4 '3. SETTING STEP
         gCSValues(5, 2, 4) = 5.75 '4. DISCHARGE "Ql"
         gCSValues(5, 2, 5) = 5 '5. DISCHARGE "Q2"
         gCSValues(5, 2, 6) = 4.4 '6. DISCHARGE "Q3"
@@ -223,9 +223,9 @@ Partial Public Class MainForm
         ' The discharge values grow steeply with the size in the label, for example Q1 in set 1 is
         ' 6.4 for "1 CB" and 16.0 here.
         gCSSize(6) = "1-1/4 CB"
-        gCSValues(6, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(6, 1, 2) = 50 '2. C VALUE
-        gCSValues(6, 1, 3) = 4 '3. EXPONENT
+        gCSValues(6, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(6, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(6, 1, 3) = 4 '3. SETTING STEP
         gCSValues(6, 1, 4) = 16.0 '4. DISCHARGE "Ql"
         gCSValues(6, 1, 5) = 13.8 '5. DISCHARGE "Q2"
         gCSValues(6, 1, 6) = 12.0 '6. DISCHARGE "Q3"
@@ -241,9 +241,9 @@ Partial Public Class MainForm
         gCSValues(6, 1, 16) = 1.89 '16. DISCHARGE "Q13"
         gCSValues(6, 1, 17) = 1.56 '17. DISCHARGE "Q14"
         gCSValues(6, 1, 18) = -1
-        gCSValues(6, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(6, 2, 2) = 50 '2. C VALUE
-        gCSValues(6, 2, 3) = 4 '3. EXPONENT
+        gCSValues(6, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(6, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(6, 2, 3) = 4 '3. SETTING STEP
         gCSValues(6, 2, 4) = 12.5 '4. DISCHARGE "Ql"
         gCSValues(6, 2, 5) = 11.3 '5. DISCHARGE "Q2"
         gCSValues(6, 2, 6) = 10.1 '6. DISCHARGE "Q3"
@@ -260,9 +260,9 @@ Partial Public Class MainForm
         gCSValues(6, 2, 17) = 1.5 '17. DISCHARGE "Q14"
         gCSValues(6, 2, 18) = -1
         gCSSize(7) = "1-1/2 CB"
-        gCSValues(7, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(7, 1, 2) = 50 '2. C VALUE
-        gCSValues(7, 1, 3) = 4 '3. EXPONENT
+        gCSValues(7, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(7, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(7, 1, 3) = 4 '3. SETTING STEP
         gCSValues(7, 1, 4) = 23.9 '4. DISCHARGE "Ql"
         gCSValues(7, 1, 5) = 22.0 '5. DISCHARGE "Q2"
         gCSValues(7, 1, 6) = 20.2 '6. DISCHARGE "Q3"
@@ -278,9 +278,9 @@ Partial Public Class MainForm
         gCSValues(7, 1, 16) = 4.3 '16. DISCHARGE "Q13"
         gCSValues(7, 1, 17) = 3.21 '17. DISCHARGE "Q14"
         gCSValues(7, 1, 18) = -1
-        gCSValues(7, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(7, 2, 2) = 50 '2. C VALUE
-        gCSValues(7, 2, 3) = 4 '3. EXPONENT
+        gCSValues(7, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(7, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(7, 2, 3) = 4 '3. SETTING STEP
         gCSValues(7, 2, 4) = 19.9 '4. DISCHARGE "Ql"
         gCSValues(7, 2, 5) = 18.3 '5. DISCHARGE "Q2"
         gCSValues(7, 2, 6) = 16.9 '6. DISCHARGE "Q3"
@@ -299,9 +299,9 @@ Partial Public Class MainForm
         ' Set 2 Q1 is 40.0 against 53.0 in set 1, so the two sets differ by a quarter or more at
         ' the first point in this entry.
         gCSSize(8) = "2 CB"
-        gCSValues(8, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(8, 1, 2) = 50 '2. C VALUE
-        gCSValues(8, 1, 3) = 4 '3. EXPONENT
+        gCSValues(8, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(8, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(8, 1, 3) = 4 '3. SETTING STEP
         gCSValues(8, 1, 4) = 53.0 '4. DISCHARGE "Ql"
         gCSValues(8, 1, 5) = 46.0 '5. DISCHARGE "Q2"
         gCSValues(8, 1, 6) = 38.5 '6. DISCHARGE "Q3"
@@ -317,9 +317,9 @@ Partial Public Class MainForm
         gCSValues(8, 1, 16) = 3.79 '16. DISCHARGE "Q13"
         gCSValues(8, 1, 17) = 2.82 '17. DISCHARGE "Q14"
         gCSValues(8, 1, 18) = -1
-        gCSValues(8, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(8, 2, 2) = 50 '2. C VALUE
-        gCSValues(8, 2, 3) = 4 '3. EXPONENT
+        gCSValues(8, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(8, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(8, 2, 3) = 4 '3. SETTING STEP
         gCSValues(8, 2, 4) = 40.0 '4. DISCHARGE "Ql"
         gCSValues(8, 2, 5) = 35.0 '5. DISCHARGE "Q2"
         gCSValues(8, 2, 6) = 30.1 '6. DISCHARGE "Q3"
@@ -336,9 +336,9 @@ Partial Public Class MainForm
         gCSValues(8, 2, 17) = 2.81 '17. DISCHARGE "Q14"
         gCSValues(8, 2, 18) = -1
         gCSSize(9) = "2-1/2 CB"
-        gCSValues(9, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(9, 1, 2) = 50 '2. C VALUE
-        gCSValues(9, 1, 3) = 4 '3. EXPONENT
+        gCSValues(9, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(9, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(9, 1, 3) = 4 '3. SETTING STEP
         gCSValues(9, 1, 4) = 83 '4. DISCHARGE "Ql"
         gCSValues(9, 1, 5) = 73 '5. DISCHARGE "Q2"
         gCSValues(9, 1, 6) = 64 '6. DISCHARGE "Q3"
@@ -354,9 +354,9 @@ Partial Public Class MainForm
         gCSValues(9, 1, 16) = 7.7 '16. DISCHARGE "Q13"
         gCSValues(9, 1, 17) = 6.3 '17. DISCHARGE "Q14"
         gCSValues(9, 1, 18) = -1
-        gCSValues(9, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(9, 2, 2) = 50 '2. C VALUE
-        gCSValues(9, 2, 3) = 4 '3. EXPONENT
+        gCSValues(9, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(9, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(9, 2, 3) = 4 '3. SETTING STEP
         gCSValues(9, 2, 4) = 65 '4. DISCHARGE "Ql"
         gCSValues(9, 2, 5) = 58 '5. DISCHARGE "Q2"
         gCSValues(9, 2, 6) = 51 '6. DISCHARGE "Q3"
@@ -373,9 +373,9 @@ Partial Public Class MainForm
         gCSValues(9, 2, 17) = 6.2 '17. DISCHARGE "Q14"
         gCSValues(9, 2, 18) = -1
         gCSSize(10) = "3 CB"
-        gCSValues(10, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(10, 1, 2) = 50 '2. C VALUE
-        gCSValues(10, 1, 3) = 4 '3. EXPONENT
+        gCSValues(10, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(10, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(10, 1, 3) = 4 '3. SETTING STEP
         gCSValues(10, 1, 4) = 141 '4. DISCHARGE "Ql"
         gCSValues(10, 1, 5) = 127 '5. DISCHARGE "Q2"
         gCSValues(10, 1, 6) = 111 '6. DISCHARGE "Q3"
@@ -391,9 +391,9 @@ Partial Public Class MainForm
         gCSValues(10, 1, 16) = 15.8 '16. DISCHARGE "Q13"
         gCSValues(10, 1, 17) = 12.0 '17. DISCHARGE "Q14"
         gCSValues(10, 1, 18) = -1
-        gCSValues(10, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(10, 2, 2) = 50 '2. C VALUE
-        gCSValues(10, 2, 3) = 4 '3. EXPONENT
+        gCSValues(10, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(10, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(10, 2, 3) = 4 '3. SETTING STEP
         gCSValues(10, 2, 4) = 112.0 '4. DISCHARGE "Ql"
         gCSValues(10, 2, 5) = 100.0 '5. DISCHARGE "Q2"
         gCSValues(10, 2, 6) = 90.0 '6. DISCHARGE "Q3"
@@ -409,14 +409,14 @@ Partial Public Class MainForm
         gCSValues(10, 2, 16) = 14.8 '16. DISCHARGE "Q13"
         gCSValues(10, 2, 17) = 11.8 '17. DISCHARGE "Q14"
         gCSValues(10, 2, 18) = -1
-        ' "4 CB" is the last entry whose pipe size field is 0 and whose exponent is 4.
+        ' "4 CB" is the last entry whose lowest setting is 0 and whose step is 4.
         gCSSize(11) = "4 CB"
         ' From Q5 on in this entry, set 2 values come out at or above set 1 (127 vs 123 is the
         ' exception at Q5, then 103 vs 103 and 80 vs 84). The two sets are not ordered the same
         ' way at every point.
-        gCSValues(11, 1, 1) = 0 '1. PIPE SIZE
-        gCSValues(11, 1, 2) = 50 '2. C VALUE
-        gCSValues(11, 1, 3) = 4 '3. EXPONENT
+        gCSValues(11, 1, 1) = 0 '1. LOWEST SETTING
+        gCSValues(11, 1, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(11, 1, 3) = 4 '3. SETTING STEP
         gCSValues(11, 1, 4) = 275 '4. DISCHARGE "Ql"
         gCSValues(11, 1, 5) = 229 '5. DISCHARGE "Q2"
         gCSValues(11, 1, 6) = 189 '6. DISCHARGE "Q3"
@@ -432,9 +432,9 @@ Partial Public Class MainForm
         gCSValues(11, 1, 16) = 11.1 '16. DISCHARGE "Q13"
         gCSValues(11, 1, 17) = 7.1 '17. DISCHARGE "Q14"
         gCSValues(11, 1, 18) = -1
-        gCSValues(11, 2, 1) = 0 '1. PIPE SIZE
-        gCSValues(11, 2, 2) = 50 '2. C VALUE
-        gCSValues(11, 2, 3) = 4 '3. EXPONENT
+        gCSValues(11, 2, 1) = 0 '1. LOWEST SETTING
+        gCSValues(11, 2, 2) = 50 '2. HIGHEST SETTING
+        gCSValues(11, 2, 3) = 4 '3. SETTING STEP
         gCSValues(11, 2, 4) = 250 '4. DISCHARGE "Ql"
         gCSValues(11, 2, 5) = 204 '5. DISCHARGE "Q2"
         gCSValues(11, 2, 6) = 175 '6. DISCHARGE "Q3"
@@ -450,13 +450,13 @@ Partial Public Class MainForm
         gCSValues(11, 2, 16) = 11.5 '16. DISCHARGE "Q13"
         gCSValues(11, 2, 17) = 7.3 '17. DISCHARGE "Q14"
         gCSValues(11, 2, 18) = -1
-        ' Entry 12 starts a group with pipe size 10, C value 100 and exponent 10. Its discharge
-        ' lists run the other way from entries 1 to 11: Q1 is the smallest value in the row. Each
-        ' list has 10 values, Q1 to Q10.
+        ' Entry 12 starts a group with lowest setting 10, highest setting 100 and step 10. Its
+        ' discharge lists run the other way from entries 1 to 11: Q1 is the smallest value in the
+        ' row. Each list has 10 values, Q1 to Q10.
         gCSSize(12) = "4 LG-CB"
-        gCSValues(12, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(12, 1, 2) = 100 '2. C VALUE
-        gCSValues(12, 1, 3) = 10 '3. EXPONENT
+        gCSValues(12, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(12, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(12, 1, 3) = 10 '3. SETTING STEP
         gCSValues(12, 1, 4) = 28 '4. DISCHARGE "Ql"
         gCSValues(12, 1, 5) = 51 '5. DISCHARGE "Q2"
         gCSValues(12, 1, 6) = 70 '6. DISCHARGE "Q3"
@@ -472,9 +472,9 @@ Partial Public Class MainForm
         ' In every entry from 12 to 33, set 2 repeats set 1 value for value. Changing a number in
         ' one set leaves the other set unchanged, so the two sets drift apart unless both are
         ' edited.
-        gCSValues(12, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(12, 2, 2) = 100 '2. C VALUE
-        gCSValues(12, 2, 3) = 10 '3. EXPONENT
+        gCSValues(12, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(12, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(12, 2, 3) = 10 '3. SETTING STEP
         gCSValues(12, 2, 4) = 28 '4. DISCHARGE "Ql"
         gCSValues(12, 2, 5) = 51 '5. DISCHARGE "Q2"
         gCSValues(12, 2, 6) = 70 '6. DISCHARGE "Q3"
@@ -488,9 +488,9 @@ Partial Public Class MainForm
         gCSValues(12, 2, 14) = -1
         ' The "LG-CB" entries run from 12 to 15, labelled by sizes 4, 5, 6 and 8.
         gCSSize(13) = "5 LG-CB"
-        gCSValues(13, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(13, 1, 2) = 100 '2. C VALUE
-        gCSValues(13, 1, 3) = 10 '3. EXPONENT
+        gCSValues(13, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(13, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(13, 1, 3) = 10 '3. SETTING STEP
         gCSValues(13, 1, 4) = 37 '4. DISCHARGE "Ql"
         gCSValues(13, 1, 5) = 65 '5. DISCHARGE "Q2"
         gCSValues(13, 1, 6) = 91 '6. DISCHARGE "Q3"
@@ -502,9 +502,9 @@ Partial Public Class MainForm
         gCSValues(13, 1, 12) = 395 '12. DISCHARGE "Q9"
         gCSValues(13, 1, 13) = 433 '13. DISCHARGE "Q10"
         gCSValues(13, 1, 14) = -1
-        gCSValues(13, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(13, 2, 2) = 100 '2. C VALUE
-        gCSValues(13, 2, 3) = 10 '3. EXPONENT
+        gCSValues(13, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(13, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(13, 2, 3) = 10 '3. SETTING STEP
         gCSValues(13, 2, 4) = 37 '4. DISCHARGE "Ql"
         gCSValues(13, 2, 5) = 65 '5. DISCHARGE "Q2"
         gCSValues(13, 2, 6) = 91 '6. DISCHARGE "Q3"
@@ -517,9 +517,9 @@ Partial Public Class MainForm
         gCSValues(13, 2, 13) = 433 '13. DISCHARGE "Q10"
         gCSValues(13, 2, 14) = -1
         gCSSize(14) = "6 LG-CB"
-        gCSValues(14, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(14, 1, 2) = 100 '2. C VALUE
-        gCSValues(14, 1, 3) = 10 '3. EXPONENT
+        gCSValues(14, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(14, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(14, 1, 3) = 10 '3. SETTING STEP
         gCSValues(14, 1, 4) = 53 '4. DISCHARGE "Ql"
         gCSValues(14, 1, 5) = 88 '5. DISCHARGE "Q2"
         gCSValues(14, 1, 6) = 124 '6. DISCHARGE "Q3"
@@ -531,9 +531,9 @@ Partial Public Class MainForm
         gCSValues(14, 1, 12) = 589 '12. DISCHARGE "Q9"
         gCSValues(14, 1, 13) = 658 '13. DISCHARGE "Q10"
         gCSValues(14, 1, 14) = -1
-        gCSValues(14, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(14, 2, 2) = 100 '2. C VALUE
-        gCSValues(14, 2, 3) = 10 '3. EXPONENT
+        gCSValues(14, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(14, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(14, 2, 3) = 10 '3. SETTING STEP
         gCSValues(14, 2, 4) = 53 '4. DISCHARGE "Ql"
         gCSValues(14, 2, 5) = 88 '5. DISCHARGE "Q2"
         gCSValues(14, 2, 6) = 124 '6. DISCHARGE "Q3"
@@ -548,9 +548,9 @@ Partial Public Class MainForm
         ' "8 LG-CB" is the last of the "LG-CB" group. Entry 16 starts the "3D" labels with the
         ' same header values.
         gCSSize(15) = "8 LG-CB"
-        gCSValues(15, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(15, 1, 2) = 100 '2. C VALUE
-        gCSValues(15, 1, 3) = 10 '3. EXPONENT
+        gCSValues(15, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(15, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(15, 1, 3) = 10 '3. SETTING STEP
         gCSValues(15, 1, 4) = 72 '4. DISCHARGE "Ql"
         gCSValues(15, 1, 5) = 136 '5. DISCHARGE "Q2"
         gCSValues(15, 1, 6) = 186 '6. DISCHARGE "Q3"
@@ -562,9 +562,9 @@ Partial Public Class MainForm
         gCSValues(15, 1, 12) = 769 '12. DISCHARGE "Q9"
         gCSValues(15, 1, 13) = 869 '13. DISCHARGE "Q10"
         gCSValues(15, 1, 14) = -1
-        gCSValues(15, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(15, 2, 2) = 100 '2. C VALUE
-        gCSValues(15, 2, 3) = 10 '3. EXPONENT
+        gCSValues(15, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(15, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(15, 2, 3) = 10 '3. SETTING STEP
         gCSValues(15, 2, 4) = 72 '4. DISCHARGE "Ql"
         gCSValues(15, 2, 5) = 136 '5. DISCHARGE "Q2"
         gCSValues(15, 2, 6) = 186 '6. DISCHARGE "Q3"
@@ -579,9 +579,9 @@ Partial Public Class MainForm
         ' The "3D" entries run from 16 to 23, labelled by sizes 2, 2-1/2, 3, 4, 5, 6, 8 and 10.
         ' Each has 10 discharge values, with its marker at field 14.
         gCSSize(16) = "2 3D"
-        gCSValues(16, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(16, 1, 2) = 100 '2. C VALUE
-        gCSValues(16, 1, 3) = 10 '3. EXPONENT
+        gCSValues(16, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(16, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(16, 1, 3) = 10 '3. SETTING STEP
         gCSValues(16, 1, 4) = 11.25 '4. DISCHARGE "Ql"
         gCSValues(16, 1, 5) = 26.33 '5. DISCHARGE "Q2"
         gCSValues(16, 1, 6) = 35.82 '6. DISCHARGE "Q3"
@@ -593,9 +593,9 @@ Partial Public Class MainForm
         gCSValues(16, 1, 12) = 106.3 '12. DISCHARGE "Q9"
         gCSValues(16, 1, 13) = 113.99 '13. DISCHARGE "Q10"
         gCSValues(16, 1, 14) = -1
-        gCSValues(16, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(16, 2, 2) = 100 '2. C VALUE
-        gCSValues(16, 2, 3) = 10 '3. EXPONENT
+        gCSValues(16, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(16, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(16, 2, 3) = 10 '3. SETTING STEP
         gCSValues(16, 2, 4) = 11.25 '4. DISCHARGE "Ql"
         gCSValues(16, 2, 5) = 26.33 '5. DISCHARGE "Q2"
         gCSValues(16, 2, 6) = 35.82 '6. DISCHARGE "Q3"
@@ -610,9 +610,9 @@ Partial Public Class MainForm
         ' Q7 here holds 84.96, the same value as Q7 of "2 3D". Values can repeat across entries,
         ' so no lookup may assume a value identifies a single entry.
         gCSSize(17) = "2-1/2 3D"
-        gCSValues(17, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(17, 1, 2) = 100 '2. C VALUE
-        gCSValues(17, 1, 3) = 10 '3. EXPONENT
+        gCSValues(17, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(17, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(17, 1, 3) = 10 '3. SETTING STEP
         gCSValues(17, 1, 4) = 14.49 '4. DISCHARGE "Ql"
         gCSValues(17, 1, 5) = 28.23 '5. DISCHARGE "Q2"
         gCSValues(17, 1, 6) = 41.28 '6. DISCHARGE "Q3"
@@ -624,9 +624,9 @@ Partial Public Class MainForm
         gCSValues(17, 1, 12) = 98.62 '12. DISCHARGE "Q9"
         gCSValues(17, 1, 13) = 106.15 '13. DISCHARGE "Q10"
         gCSValues(17, 1, 14) = -1
-        gCSValues(17, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(17, 2, 2) = 100 '2. C VALUE
-        gCSValues(17, 2, 3) = 10 '3. EXPONENT
+        gCSValues(17, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(17, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(17, 2, 3) = 10 '3. SETTING STEP
         gCSValues(17, 2, 4) = 14.49 '4. DISCHARGE "Ql"
         gCSValues(17, 2, 5) = 28.23 '5. DISCHARGE "Q2"
         gCSValues(17, 2, 6) = 41.28 '6. DISCHARGE "Q3"
@@ -639,9 +639,9 @@ Partial Public Class MainForm
         gCSValues(17, 2, 13) = 106.15 '13. DISCHARGE "Q10"
         gCSValues(17, 2, 14) = -1
         gCSSize(18) = "3 3D"
-        gCSValues(18, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(18, 1, 2) = 100 '2. C VALUE
-        gCSValues(18, 1, 3) = 10 '3. EXPONENT
+        gCSValues(18, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(18, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(18, 1, 3) = 10 '3. SETTING STEP
         gCSValues(18, 1, 4) = 22.68 '4. DISCHARGE "Ql"
         gCSValues(18, 1, 5) = 50.98 '5. DISCHARGE "Q2"
         gCSValues(18, 1, 6) = 87.75 '6. DISCHARGE "Q3"
@@ -653,9 +653,9 @@ Partial Public Class MainForm
         gCSValues(18, 1, 12) = 219.88 '12. DISCHARGE "Q9"
         gCSValues(18, 1, 13) = 240.31 '13. DISCHARGE "Q10"
         gCSValues(18, 1, 14) = -1
-        gCSValues(18, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(18, 2, 2) = 100 '2. C VALUE
-        gCSValues(18, 2, 3) = 10 '3. EXPONENT
+        gCSValues(18, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(18, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(18, 2, 3) = 10 '3. SETTING STEP
         gCSValues(18, 2, 4) = 22.68 '4. DISCHARGE "Ql"
         gCSValues(18, 2, 5) = 50.98 '5. DISCHARGE "Q2"
         gCSValues(18, 2, 6) = 87.75 '6. DISCHARGE "Q3"
@@ -668,9 +668,9 @@ Partial Public Class MainForm
         gCSValues(18, 2, 13) = 240.31 '13. DISCHARGE "Q10"
         gCSValues(18, 2, 14) = -1
         gCSSize(19) = "4 3D"
-        gCSValues(19, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(19, 1, 2) = 100 '2. C VALUE
-        gCSValues(19, 1, 3) = 10 '3. EXPONENT
+        gCSValues(19, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(19, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(19, 1, 3) = 10 '3. SETTING STEP
         gCSValues(19, 1, 4) = 52.43 '4. DISCHARGE "Ql"
         gCSValues(19, 1, 5) = 93.81 '5. DISCHARGE "Q2"
         gCSValues(19, 1, 6) = 143.3 '6. DISCHARGE "Q3"
@@ -682,9 +682,9 @@ Partial Public Class MainForm
         gCSValues(19, 1, 12) = 417.96 '12. DISCHARGE "Q9"
         gCSValues(19, 1, 13) = 461.77 '13. DISCHARGE "Q10"
         gCSValues(19, 1, 14) = -1
-        gCSValues(19, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(19, 2, 2) = 100 '2. C VALUE
-        gCSValues(19, 2, 3) = 10 '3. EXPONENT
+        gCSValues(19, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(19, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(19, 2, 3) = 10 '3. SETTING STEP
         gCSValues(19, 2, 4) = 52.43 '4. DISCHARGE "Ql"
         gCSValues(19, 2, 5) = 93.81 '5. DISCHARGE "Q2"
         gCSValues(19, 2, 6) = 143.3 '6. DISCHARGE "Q3"
@@ -697,9 +697,9 @@ Partial Public Class MainForm
         gCSValues(19, 2, 13) = 461.77 '13. DISCHARGE "Q10"
         gCSValues(19, 2, 14) = -1
         gCSSize(20) = "5 3D"
-        gCSValues(20, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(20, 1, 2) = 100 '2. C VALUE
-        gCSValues(20, 1, 3) = 10 '3. EXPONENT
+        gCSValues(20, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(20, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(20, 1, 3) = 10 '3. SETTING STEP
         gCSValues(20, 1, 4) = 57.91 '4. DISCHARGE "Ql"
         gCSValues(20, 1, 5) = 125.46 '5. DISCHARGE "Q2"
         gCSValues(20, 1, 6) = 192.25 '6. DISCHARGE "Q3"
@@ -711,9 +711,9 @@ Partial Public Class MainForm
         gCSValues(20, 1, 12) = 582.84 '12. DISCHARGE "Q9"
         gCSValues(20, 1, 13) = 636.6 '13. DISCHARGE "Q10"
         gCSValues(20, 1, 14) = -1
-        gCSValues(20, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(20, 2, 2) = 100 '2. C VALUE
-        gCSValues(20, 2, 3) = 10 '3. EXPONENT
+        gCSValues(20, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(20, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(20, 2, 3) = 10 '3. SETTING STEP
         gCSValues(20, 2, 4) = 57.91 '4. DISCHARGE "Ql"
         gCSValues(20, 2, 5) = 125.46 '5. DISCHARGE "Q2"
         gCSValues(20, 2, 6) = 192.25 '6. DISCHARGE "Q3"
@@ -726,9 +726,9 @@ Partial Public Class MainForm
         gCSValues(20, 2, 13) = 636.6 '13. DISCHARGE "Q10"
         gCSValues(20, 2, 14) = -1
         gCSSize(21) = "6 3D"
-        gCSValues(21, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(21, 1, 2) = 100 '2. C VALUE
-        gCSValues(21, 1, 3) = 10 '3. EXPONENT
+        gCSValues(21, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(21, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(21, 1, 3) = 10 '3. SETTING STEP
         gCSValues(21, 1, 4) = 106.39 '4. DISCHARGE "Ql"
         gCSValues(21, 1, 5) = 186.92 '5. DISCHARGE "Q2"
         gCSValues(21, 1, 6) = 255.24 '6. DISCHARGE "Q3"
@@ -740,9 +740,9 @@ Partial Public Class MainForm
         gCSValues(21, 1, 12) = 795.75 '12. DISCHARGE "Q9"
         gCSValues(21, 1, 13) = 876.33 '13. DISCHARGE "Q10"
         gCSValues(21, 1, 14) = -1
-        gCSValues(21, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(21, 2, 2) = 100 '2. C VALUE
-        gCSValues(21, 2, 3) = 10 '3. EXPONENT
+        gCSValues(21, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(21, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(21, 2, 3) = 10 '3. SETTING STEP
         gCSValues(21, 2, 4) = 106.39 '4. DISCHARGE "Ql"
         gCSValues(21, 2, 5) = 186.92 '5. DISCHARGE "Q2"
         gCSValues(21, 2, 6) = 255.24 '6. DISCHARGE "Q3"
@@ -757,9 +757,9 @@ Partial Public Class MainForm
         ' Q1 of "8 3D" is 113.99, the same number as Q10 of "2 3D". Matching numbers in different
         ' entries are separate data.
         gCSSize(22) = "8 3D"
-        gCSValues(22, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(22, 1, 2) = 100 '2. C VALUE
-        gCSValues(22, 1, 3) = 10 '3. EXPONENT
+        gCSValues(22, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(22, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(22, 1, 3) = 10 '3. SETTING STEP
         gCSValues(22, 1, 4) = 113.99 '4. DISCHARGE "Ql"
         gCSValues(22, 1, 5) = 241.81 '5. DISCHARGE "Q2"
         gCSValues(22, 1, 6) = 369.83 '6. DISCHARGE "Q3"
@@ -771,9 +771,9 @@ Partial Public Class MainForm
         gCSValues(22, 1, 12) = 1109.96 '12. DISCHARGE "Q9"
         gCSValues(22, 1, 13) = 1232.78 '13. DISCHARGE "Q10"
         gCSValues(22, 1, 14) = -1
-        gCSValues(22, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(22, 2, 2) = 100 '2. C VALUE
-        gCSValues(22, 2, 3) = 10 '3. EXPONENT
+        gCSValues(22, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(22, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(22, 2, 3) = 10 '3. SETTING STEP
         gCSValues(22, 2, 4) = 113.99 '4. DISCHARGE "Ql"
         gCSValues(22, 2, 5) = 241.81 '5. DISCHARGE "Q2"
         gCSValues(22, 2, 6) = 369.83 '6. DISCHARGE "Q3"
@@ -788,9 +788,9 @@ Partial Public Class MainForm
         ' "10 3D" is the last "3D" entry. Its Q10 of 2332.77 is the largest value in the "3D"
         ' group.
         gCSSize(23) = "10 3D"
-        gCSValues(23, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(23, 1, 2) = 100 '2. C VALUE
-        gCSValues(23, 1, 3) = 10 '3. EXPONENT
+        gCSValues(23, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(23, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(23, 1, 3) = 10 '3. SETTING STEP
         gCSValues(23, 1, 4) = 199.35 '4. DISCHARGE "Ql"
         gCSValues(23, 1, 5) = 430.84 '5. DISCHARGE "Q2"
         gCSValues(23, 1, 6) = 669.33 '6. DISCHARGE "Q3"
@@ -802,9 +802,9 @@ Partial Public Class MainForm
         gCSValues(23, 1, 12) = 2086.5 '12. DISCHARGE "Q9"
         gCSValues(23, 1, 13) = 2332.77 '13. DISCHARGE "Q10"
         gCSValues(23, 1, 14) = -1
-        gCSValues(23, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(23, 2, 2) = 100 '2. C VALUE
-        gCSValues(23, 2, 3) = 10 '3. EXPONENT
+        gCSValues(23, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(23, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(23, 2, 3) = 10 '3. SETTING STEP
         gCSValues(23, 2, 4) = 199.35 '4. DISCHARGE "Ql"
         gCSValues(23, 2, 5) = 430.84 '5. DISCHARGE "Q2"
         gCSValues(23, 2, 6) = 669.33 '6. DISCHARGE "Q3"
@@ -819,9 +819,9 @@ Partial Public Class MainForm
         ' The "3DS" entries run from 24 to 33, labelled by sizes 2, 2-1/2, 3, 4, 5, 6, 8, 10, 12
         ' and 14. They use the same header as the "3D" group and have 10 discharge values each.
         gCSSize(24) = "2 3DS"
-        gCSValues(24, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(24, 1, 2) = 100 '2. C VALUE
-        gCSValues(24, 1, 3) = 10 '3. EXPONENT
+        gCSValues(24, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(24, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(24, 1, 3) = 10 '3. SETTING STEP
         gCSValues(24, 1, 4) = 12.16 '4. DISCHARGE "Ql"
         gCSValues(24, 1, 5) = 25.33 '5. DISCHARGE "Q2"
         gCSValues(24, 1, 6) = 34.96 '6. DISCHARGE "Q3"
@@ -833,9 +833,9 @@ Partial Public Class MainForm
         gCSValues(24, 1, 12) = 79.62 '12. DISCHARGE "Q9"
         gCSValues(24, 1, 13) = 85.02 '13. DISCHARGE "Q10"
         gCSValues(24, 1, 14) = -1
-        gCSValues(24, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(24, 2, 2) = 100 '2. C VALUE
-        gCSValues(24, 2, 3) = 10 '3. EXPONENT
+        gCSValues(24, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(24, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(24, 2, 3) = 10 '3. SETTING STEP
         gCSValues(24, 2, 4) = 12.16 '4. DISCHARGE "Ql"
         gCSValues(24, 2, 5) = 25.33 '5. DISCHARGE "Q2"
         gCSValues(24, 2, 6) = 34.96 '6. DISCHARGE "Q3"
@@ -848,9 +848,9 @@ Partial Public Class MainForm
         gCSValues(24, 2, 13) = 85.02 '13. DISCHARGE "Q10"
         gCSValues(24, 2, 14) = -1
         gCSSize(25) = "2-1/2 3DS"
-        gCSValues(25, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(25, 1, 2) = 100 '2. C VALUE
-        gCSValues(25, 1, 3) = 10 '3. EXPONENT
+        gCSValues(25, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(25, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(25, 1, 3) = 10 '3. SETTING STEP
         gCSValues(25, 1, 4) = 19.44 '4. DISCHARGE "Ql"
         gCSValues(25, 1, 5) = 34.47 '5. DISCHARGE "Q2"
         gCSValues(25, 1, 6) = 48.26 '6. DISCHARGE "Q3"
@@ -862,9 +862,9 @@ Partial Public Class MainForm
         gCSValues(25, 1, 12) = 108.22 '12. DISCHARGE "Q9"
         gCSValues(25, 1, 13) = 115.06 '13. DISCHARGE "Q10"
         gCSValues(25, 1, 14) = -1
-        gCSValues(25, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(25, 2, 2) = 100 '2. C VALUE
-        gCSValues(25, 2, 3) = 10 '3. EXPONENT
+        gCSValues(25, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(25, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(25, 2, 3) = 10 '3. SETTING STEP
         gCSValues(25, 2, 4) = 19.44 '4. DISCHARGE "Ql"
         gCSValues(25, 2, 5) = 34.47 '5. DISCHARGE "Q2"
         gCSValues(25, 2, 6) = 48.26 '6. DISCHARGE "Q3"
@@ -877,9 +877,9 @@ Partial Public Class MainForm
         gCSValues(25, 2, 13) = 115.06 '13. DISCHARGE "Q10"
         gCSValues(25, 2, 14) = -1
         gCSSize(26) = "3 3DS"
-        gCSValues(26, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(26, 1, 2) = 100 '2. C VALUE
-        gCSValues(26, 1, 3) = 10 '3. EXPONENT
+        gCSValues(26, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(26, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(26, 1, 3) = 10 '3. SETTING STEP
         gCSValues(26, 1, 4) = 36.07 '4. DISCHARGE "Ql"
         gCSValues(26, 1, 5) = 56.63 '5. DISCHARGE "Q2"
         gCSValues(26, 1, 6) = 80.6 '6. DISCHARGE "Q3"
@@ -891,9 +891,9 @@ Partial Public Class MainForm
         gCSValues(26, 1, 12) = 191.5 '12. DISCHARGE "Q9"
         gCSValues(26, 1, 13) = 203.1 '13. DISCHARGE "Q10"
         gCSValues(26, 1, 14) = -1
-        gCSValues(26, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(26, 2, 2) = 100 '2. C VALUE
-        gCSValues(26, 2, 3) = 10 '3. EXPONENT
+        gCSValues(26, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(26, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(26, 2, 3) = 10 '3. SETTING STEP
         gCSValues(26, 2, 4) = 36.07 '4. DISCHARGE "Ql"
         gCSValues(26, 2, 5) = 56.63 '5. DISCHARGE "Q2"
         gCSValues(26, 2, 6) = 80.6 '6. DISCHARGE "Q3"
@@ -906,9 +906,9 @@ Partial Public Class MainForm
         gCSValues(26, 2, 13) = 203.1 '13. DISCHARGE "Q10"
         gCSValues(26, 2, 14) = -1
         gCSSize(27) = "4 3DS"
-        gCSValues(27, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(27, 1, 2) = 100 '2. C VALUE
-        gCSValues(27, 1, 3) = 10 '3. EXPONENT
+        gCSValues(27, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(27, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(27, 1, 3) = 10 '3. SETTING STEP
         gCSValues(27, 1, 4) = 44.05 '4. DISCHARGE "Ql"
         gCSValues(27, 1, 5) = 88.08 '5. DISCHARGE "Q2"
         gCSValues(27, 1, 6) = 128.45 '6. DISCHARGE "Q3"
@@ -920,9 +920,9 @@ Partial Public Class MainForm
         gCSValues(27, 1, 12) = 324.96 '12. DISCHARGE "Q9"
         gCSValues(27, 1, 13) = 353.24 '13. DISCHARGE "Q10"
         gCSValues(27, 1, 14) = -1
-        gCSValues(27, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(27, 2, 2) = 100 '2. C VALUE
-        gCSValues(27, 2, 3) = 10 '3. EXPONENT
+        gCSValues(27, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(27, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(27, 2, 3) = 10 '3. SETTING STEP
         gCSValues(27, 2, 4) = 44.05 '4. DISCHARGE "Ql"
         gCSValues(27, 2, 5) = 88.08 '5. DISCHARGE "Q2"
         gCSValues(27, 2, 6) = 128.45 '6. DISCHARGE "Q3"
@@ -935,9 +935,9 @@ Partial Public Class MainForm
         gCSValues(27, 2, 13) = 353.24 '13. DISCHARGE "Q10"
         gCSValues(27, 2, 14) = -1
         gCSSize(28) = "5 3DS"
-        gCSValues(28, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(28, 1, 2) = 100 '2. C VALUE
-        gCSValues(28, 1, 3) = 10 '3. EXPONENT
+        gCSValues(28, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(28, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(28, 1, 3) = 10 '3. SETTING STEP
         gCSValues(28, 1, 4) = 55.5 '4. DISCHARGE "Ql"
         gCSValues(28, 1, 5) = 113.99 '5. DISCHARGE "Q2"
         gCSValues(28, 1, 6) = 175.5 '6. DISCHARGE "Q3"
@@ -949,9 +949,9 @@ Partial Public Class MainForm
         gCSValues(28, 1, 12) = 468.46 '12. DISCHARGE "Q9"
         gCSValues(28, 1, 13) = 506.38 '13. DISCHARGE "Q10"
         gCSValues(28, 1, 14) = -1
-        gCSValues(28, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(28, 2, 2) = 100 '2. C VALUE
-        gCSValues(28, 2, 3) = 10 '3. EXPONENT
+        gCSValues(28, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(28, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(28, 2, 3) = 10 '3. SETTING STEP
         gCSValues(28, 2, 4) = 55.5 '4. DISCHARGE "Ql"
         gCSValues(28, 2, 5) = 113.99 '5. DISCHARGE "Q2"
         gCSValues(28, 2, 6) = 175.5 '6. DISCHARGE "Q3"
@@ -964,9 +964,9 @@ Partial Public Class MainForm
         gCSValues(28, 2, 13) = 506.38 '13. DISCHARGE "Q10"
         gCSValues(28, 2, 14) = -1
         gCSSize(29) = "6 3DS"
-        gCSValues(29, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(29, 1, 2) = 100 '2. C VALUE
-        gCSValues(29, 1, 3) = 10 '3. EXPONENT
+        gCSValues(29, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(29, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(29, 1, 3) = 10 '3. SETTING STEP
         gCSValues(29, 1, 4) = 84.96 '4. DISCHARGE "Ql"
         gCSValues(29, 1, 5) = 169.93 '5. DISCHARGE "Q2"
         gCSValues(29, 1, 6) = 251.43 '6. DISCHARGE "Q3"
@@ -978,9 +978,9 @@ Partial Public Class MainForm
         gCSValues(29, 1, 12) = 693.7 '12. DISCHARGE "Q9"
         gCSValues(29, 1, 13) = 762.99 '13. DISCHARGE "Q10"
         gCSValues(29, 1, 14) = -1
-        gCSValues(29, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(29, 2, 2) = 100 '2. C VALUE
-        gCSValues(29, 2, 3) = 10 '3. EXPONENT
+        gCSValues(29, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(29, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(29, 2, 3) = 10 '3. SETTING STEP
         gCSValues(29, 2, 4) = 84.96 '4. DISCHARGE "Ql"
         gCSValues(29, 2, 5) = 169.93 '5. DISCHARGE "Q2"
         gCSValues(29, 2, 6) = 251.43 '6. DISCHARGE "Q3"
@@ -993,9 +993,9 @@ Partial Public Class MainForm
         gCSValues(29, 2, 13) = 762.99 '13. DISCHARGE "Q10"
         gCSValues(29, 2, 14) = -1
         gCSSize(30) = "8 3DS"
-        gCSValues(30, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(30, 1, 2) = 100 '2. C VALUE
-        gCSValues(30, 1, 3) = 10 '3. EXPONENT
+        gCSValues(30, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(30, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(30, 1, 3) = 10 '3. SETTING STEP
         gCSValues(30, 1, 4) = 104.26 '4. DISCHARGE "Ql"
         gCSValues(30, 1, 5) = 223.49 '5. DISCHARGE "Q2"
         gCSValues(30, 1, 6) = 344.67 '6. DISCHARGE "Q3"
@@ -1007,9 +1007,9 @@ Partial Public Class MainForm
         gCSValues(30, 1, 12) = 986.21 '12. DISCHARGE "Q9"
         gCSValues(30, 1, 13) = 1074.71 '13. DISCHARGE "Q10"
         gCSValues(30, 1, 14) = -1
-        gCSValues(30, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(30, 2, 2) = 100 '2. C VALUE
-        gCSValues(30, 2, 3) = 10 '3. EXPONENT
+        gCSValues(30, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(30, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(30, 2, 3) = 10 '3. SETTING STEP
         gCSValues(30, 2, 4) = 104.26 '4. DISCHARGE "Ql"
         gCSValues(30, 2, 5) = 223.49 '5. DISCHARGE "Q2"
         gCSValues(30, 2, 6) = 344.67 '6. DISCHARGE "Q3"
@@ -1024,9 +1024,9 @@ Partial Public Class MainForm
         ' The "10 3DS" values are close to, but not equal to, those of "10 3D". For example Q1 is
         ' 201.06 here against 199.35 there, so the two groups cannot stand in for each other.
         gCSSize(31) = "10 3DS"
-        gCSValues(31, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(31, 1, 2) = 100 '2. C VALUE
-        gCSValues(31, 1, 3) = 10 '3. EXPONENT
+        gCSValues(31, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(31, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(31, 1, 3) = 10 '3. SETTING STEP
         gCSValues(31, 1, 4) = 201.06 '4. DISCHARGE "Ql"
         gCSValues(31, 1, 5) = 425.18 '5. DISCHARGE "Q2"
         gCSValues(31, 1, 6) = 648.07 '6. DISCHARGE "Q3"
@@ -1038,9 +1038,9 @@ Partial Public Class MainForm
         gCSValues(31, 1, 12) = 1716.52 '12. DISCHARGE "Q9"
         gCSValues(31, 1, 13) = 1846.13 '13. DISCHARGE "Q10"
         gCSValues(31, 1, 14) = -1
-        gCSValues(31, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(31, 2, 2) = 100 '2. C VALUE
-        gCSValues(31, 2, 3) = 10 '3. EXPONENT
+        gCSValues(31, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(31, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(31, 2, 3) = 10 '3. SETTING STEP
         gCSValues(31, 2, 4) = 201.06 '4. DISCHARGE "Ql"
         gCSValues(31, 2, 5) = 425.18 '5. DISCHARGE "Q2"
         gCSValues(31, 2, 6) = 648.07 '6. DISCHARGE "Q3"
@@ -1053,9 +1053,9 @@ Partial Public Class MainForm
         gCSValues(31, 2, 13) = 1846.13 '13. DISCHARGE "Q10"
         gCSValues(31, 2, 14) = -1
         gCSSize(32) = "12 3DS"
-        gCSValues(32, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(32, 1, 2) = 100 '2. C VALUE
-        gCSValues(32, 1, 3) = 10 '3. EXPONENT
+        gCSValues(32, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(32, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(32, 1, 3) = 10 '3. SETTING STEP
         gCSValues(32, 1, 4) = 241.81 '4. DISCHARGE "Ql"
         gCSValues(32, 1, 5) = 521.31 '5. DISCHARGE "Q2"
         gCSValues(32, 1, 6) = 796.14 '6. DISCHARGE "Q3"
@@ -1067,9 +1067,9 @@ Partial Public Class MainForm
         gCSValues(32, 1, 12) = 2228.11 '12. DISCHARGE "Q9"
         gCSValues(32, 1, 13) = 2433.35 '13. DISCHARGE "Q10"
         gCSValues(32, 1, 14) = -1
-        gCSValues(32, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(32, 2, 2) = 100 '2. C VALUE
-        gCSValues(32, 2, 3) = 10 '3. EXPONENT
+        gCSValues(32, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(32, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(32, 2, 3) = 10 '3. SETTING STEP
         gCSValues(32, 2, 4) = 241.81 '4. DISCHARGE "Ql"
         gCSValues(32, 2, 5) = 521.31 '5. DISCHARGE "Q2"
         gCSValues(32, 2, 6) = 796.14 '6. DISCHARGE "Q3"
@@ -1084,9 +1084,9 @@ Partial Public Class MainForm
         ' Q4 here carries four decimal places (1387.9144), while its neighbours carry two. Nothing
         ' in this method rounds the stored numbers.
         gCSSize(33) = "14 3DS"
-        gCSValues(33, 1, 1) = 10 '1. PIPE SIZE
-        gCSValues(33, 1, 2) = 100 '2. C VALUE
-        gCSValues(33, 1, 3) = 10 '3. EXPONENT
+        gCSValues(33, 1, 1) = 10 '1. LOWEST SETTING
+        gCSValues(33, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(33, 1, 3) = 10 '3. SETTING STEP
         gCSValues(33, 1, 4) = 269.36 '4. DISCHARGE "Ql"
         gCSValues(33, 1, 5) = 680.65 '5. DISCHARGE "Q2"
         gCSValues(33, 1, 6) = 1074.71 '6. DISCHARGE "Q3"
@@ -1098,9 +1098,9 @@ Partial Public Class MainForm
         gCSValues(33, 1, 12) = 2774.89 '12. DISCHARGE "Q9"
         gCSValues(33, 1, 13) = 3022.99 '13. DISCHARGE "Q10"
         gCSValues(33, 1, 14) = -1
-        gCSValues(33, 2, 1) = 10 '1. PIPE SIZE
-        gCSValues(33, 2, 2) = 100 '2. C VALUE
-        gCSValues(33, 2, 3) = 10 '3. EXPONENT
+        gCSValues(33, 2, 1) = 10 '1. LOWEST SETTING
+        gCSValues(33, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(33, 2, 3) = 10 '3. SETTING STEP
         gCSValues(33, 2, 4) = 269.36 '4. DISCHARGE "Ql"
         gCSValues(33, 2, 5) = 680.65 '5. DISCHARGE "Q2"
         gCSValues(33, 2, 6) = 1074.71 '6. DISCHARGE "Q3"
@@ -1112,12 +1112,12 @@ Partial Public Class MainForm
         gCSValues(33, 2, 12) = 2774.89 '12. DISCHARGE "Q9"
         gCSValues(33, 2, 13) = 3022.99 '13. DISCHARGE "Q10"
         gCSValues(33, 2, 14) = -1
-        ' Entries 34 to 42 are the "3DS-nB" group, with pipe size 20, C value 100 and exponent 10.
+        ' Entries 34 to 42 are the "3DS-nB" group, with lowest setting 20, highest 100 and step 10.
         ' Each list has only 9 values, Q1 to Q9, so the marker moves to field 13.
         gCSSize(34) = "3DS-3B"
-        gCSValues(34, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(34, 1, 2) = 100 '2. C VALUE
-        gCSValues(34, 1, 3) = 10 '3. EXPONENT
+        gCSValues(34, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(34, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(34, 1, 3) = 10 '3. SETTING STEP
         gCSValues(34, 1, 4) = 28 '4. DISCHARGE "Ql"
         gCSValues(34, 1, 5) = 43 '5. DISCHARGE "Q2"
         gCSValues(34, 1, 6) = 57 '6. DISCHARGE "Q3"
@@ -1131,9 +1131,9 @@ Partial Public Class MainForm
         ' table.
         gCSValues(34, 1, 13) = -1
         ' In this entry, set 2 still repeats set 1 exactly.
-        gCSValues(34, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(34, 2, 2) = 100 '2. C VALUE
-        gCSValues(34, 2, 3) = 10 '3. EXPONENT
+        gCSValues(34, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(34, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(34, 2, 3) = 10 '3. SETTING STEP
         gCSValues(34, 2, 4) = 28 '4. DISCHARGE "Ql"
         gCSValues(34, 2, 5) = 43 '5. DISCHARGE "Q2"
         gCSValues(34, 2, 6) = 57 '6. DISCHARGE "Q3"
@@ -1145,12 +1145,12 @@ Partial Public Class MainForm
         gCSValues(34, 2, 12) = 117 '12. DISCHARGE "Q9"
         gCSValues(34, 2, 13) = -1
         ' From this entry on, set 2 differs slightly from set 1. For example Q2 is 71 in set 1 and
-        ' 72 in set 2, and Q9 is 190 against 191. The pipe size, C value and exponent still match
-        ' between the sets.
+        ' 72 in set 2, and Q9 is 190 against 191. The lowest setting, highest setting and step
+        ' still match between the sets.
         gCSSize(35) = "3DS-4B"
-        gCSValues(35, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(35, 1, 2) = 100 '2. C VALUE
-        gCSValues(35, 1, 3) = 10 '3. EXPONENT
+        gCSValues(35, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(35, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(35, 1, 3) = 10 '3. SETTING STEP
         gCSValues(35, 1, 4) = 47 '4. DISCHARGE "Ql"
         gCSValues(35, 1, 5) = 71 '5. DISCHARGE "Q2"
         gCSValues(35, 1, 6) = 93 '6. DISCHARGE "Q3"
@@ -1161,9 +1161,9 @@ Partial Public Class MainForm
         gCSValues(35, 1, 11) = 178 '11. DISCHARGE "Q8"
         gCSValues(35, 1, 12) = 190 '12. DISCHARGE "Q9"
         gCSValues(35, 1, 13) = -1
-        gCSValues(35, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(35, 2, 2) = 100 '2. C VALUE
-        gCSValues(35, 2, 3) = 10 '3. EXPONENT
+        gCSValues(35, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(35, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(35, 2, 3) = 10 '3. SETTING STEP
         gCSValues(35, 2, 4) = 47 '4. DISCHARGE "Ql"
         gCSValues(35, 2, 5) = 72 '5. DISCHARGE "Q2"
         gCSValues(35, 2, 6) = 95 '6. DISCHARGE "Q3"
@@ -1175,9 +1175,9 @@ Partial Public Class MainForm
         gCSValues(35, 2, 12) = 191 '12. DISCHARGE "Q9"
         gCSValues(35, 2, 13) = -1
         gCSSize(36) = "3DS-5B"
-        gCSValues(36, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(36, 1, 2) = 100 '2. C VALUE
-        gCSValues(36, 1, 3) = 10 '3. EXPONENT
+        gCSValues(36, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(36, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(36, 1, 3) = 10 '3. SETTING STEP
         gCSValues(36, 1, 4) = 75 '4. DISCHARGE "Ql"
         gCSValues(36, 1, 5) = 121 '5. DISCHARGE "Q2"
         gCSValues(36, 1, 6) = 165 '6. DISCHARGE "Q3"
@@ -1188,9 +1188,9 @@ Partial Public Class MainForm
         gCSValues(36, 1, 11) = 325 '11. DISCHARGE "Q8"
         gCSValues(36, 1, 12) = 357 '12. DISCHARGE "Q9"
         gCSValues(36, 1, 13) = -1
-        gCSValues(36, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(36, 2, 2) = 100 '2. C VALUE
-        gCSValues(36, 2, 3) = 10 '3. EXPONENT
+        gCSValues(36, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(36, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(36, 2, 3) = 10 '3. SETTING STEP
         gCSValues(36, 2, 4) = 75 '4. DISCHARGE "Ql"
         gCSValues(36, 2, 5) = 121 '5. DISCHARGE "Q2"
         gCSValues(36, 2, 6) = 165 '6. DISCHARGE "Q3"
@@ -1204,9 +1204,9 @@ Partial Public Class MainForm
         ' Set 2 here is 2 to 4 percent above set 1 at each point. For example Q9 is 556 against
         ' 534.
         gCSSize(37) = "3DS-6B"
-        gCSValues(37, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(37, 1, 2) = 100 '2. C VALUE
-        gCSValues(37, 1, 3) = 10 '3. EXPONENT
+        gCSValues(37, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(37, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(37, 1, 3) = 10 '3. SETTING STEP
         gCSValues(37, 1, 4) = 110 '4. DISCHARGE "Ql"
         gCSValues(37, 1, 5) = 173 '5. DISCHARGE "Q2"
         gCSValues(37, 1, 6) = 235 '6. DISCHARGE "Q3"
@@ -1217,9 +1217,9 @@ Partial Public Class MainForm
         gCSValues(37, 1, 11) = 493 '11. DISCHARGE "Q8"
         gCSValues(37, 1, 12) = 534 '12. DISCHARGE "Q9"
         gCSValues(37, 1, 13) = -1
-        gCSValues(37, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(37, 2, 2) = 100 '2. C VALUE
-        gCSValues(37, 2, 3) = 10 '3. EXPONENT
+        gCSValues(37, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(37, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(37, 2, 3) = 10 '3. SETTING STEP
         gCSValues(37, 2, 4) = 112 '4. DISCHARGE "Ql"
         gCSValues(37, 2, 5) = 175 '5. DISCHARGE "Q2"
         gCSValues(37, 2, 6) = 238 '6. DISCHARGE "Q3"
@@ -1233,9 +1233,9 @@ Partial Public Class MainForm
         ' The gap between the sets widens toward the middle of the list here. Q6 is 569 in set 2
         ' against 550 in set 1, while Q9 is 748 against 749.
         gCSSize(38) = "3DS-8B"
-        gCSValues(38, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(38, 1, 2) = 100 '2. C VALUE
-        gCSValues(38, 1, 3) = 10 '3. EXPONENT
+        gCSValues(38, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(38, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(38, 1, 3) = 10 '3. SETTING STEP
         gCSValues(38, 1, 4) = 159 '4. DISCHARGE "Ql"
         gCSValues(38, 1, 5) = 273 '5. DISCHARGE "Q2"
         gCSValues(38, 1, 6) = 333 '6. DISCHARGE "Q3"
@@ -1246,9 +1246,9 @@ Partial Public Class MainForm
         gCSValues(38, 1, 11) = 684 '11. DISCHARGE "Q8"
         gCSValues(38, 1, 12) = 749 '12. DISCHARGE "Q9"
         gCSValues(38, 1, 13) = -1
-        gCSValues(38, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(38, 2, 2) = 100 '2. C VALUE
-        gCSValues(38, 2, 3) = 10 '3. EXPONENT
+        gCSValues(38, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(38, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(38, 2, 3) = 10 '3. SETTING STEP
         gCSValues(38, 2, 4) = 159 '4. DISCHARGE "Ql"
         gCSValues(38, 2, 5) = 278 '5. DISCHARGE "Q2"
         gCSValues(38, 2, 6) = 341 '6. DISCHARGE "Q3"
@@ -1260,9 +1260,9 @@ Partial Public Class MainForm
         gCSValues(38, 2, 12) = 748 '12. DISCHARGE "Q9"
         gCSValues(38, 2, 13) = -1
         gCSSize(39) = "3DS-10B"
-        gCSValues(39, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(39, 1, 2) = 100 '2. C VALUE
-        gCSValues(39, 1, 3) = 10 '3. EXPONENT
+        gCSValues(39, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(39, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(39, 1, 3) = 10 '3. SETTING STEP
         gCSValues(39, 1, 4) = 250 '4. DISCHARGE "Ql"
         gCSValues(39, 1, 5) = 378 '5. DISCHARGE "Q2"
         gCSValues(39, 1, 6) = 513 '6. DISCHARGE "Q3"
@@ -1273,9 +1273,9 @@ Partial Public Class MainForm
         gCSValues(39, 1, 11) = 1023 '11. DISCHARGE "Q8"
         gCSValues(39, 1, 12) = 1117 '12. DISCHARGE "Q9"
         gCSValues(39, 1, 13) = -1
-        gCSValues(39, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(39, 2, 2) = 100 '2. C VALUE
-        gCSValues(39, 2, 3) = 10 '3. EXPONENT
+        gCSValues(39, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(39, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(39, 2, 3) = 10 '3. SETTING STEP
         gCSValues(39, 2, 4) = 253 '4. DISCHARGE "Ql"
         gCSValues(39, 2, 5) = 389 '5. DISCHARGE "Q2"
         gCSValues(39, 2, 6) = 528 '6. DISCHARGE "Q3"
@@ -1287,9 +1287,9 @@ Partial Public Class MainForm
         gCSValues(39, 2, 12) = 1169 '12. DISCHARGE "Q9"
         gCSValues(39, 2, 13) = -1
         gCSSize(40) = "3DS-12B"
-        gCSValues(40, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(40, 1, 2) = 100 '2. C VALUE
-        gCSValues(40, 1, 3) = 10 '3. EXPONENT
+        gCSValues(40, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(40, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(40, 1, 3) = 10 '3. SETTING STEP
         gCSValues(40, 1, 4) = 426 '4. DISCHARGE "Ql"
         gCSValues(40, 1, 5) = 663 '5. DISCHARGE "Q2"
         gCSValues(40, 1, 6) = 883 '6. DISCHARGE "Q3"
@@ -1300,9 +1300,9 @@ Partial Public Class MainForm
         gCSValues(40, 1, 11) = 1765 '11. DISCHARGE "Q8"
         gCSValues(40, 1, 12) = 1874 '12. DISCHARGE "Q9"
         gCSValues(40, 1, 13) = -1
-        gCSValues(40, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(40, 2, 2) = 100 '2. C VALUE
-        gCSValues(40, 2, 3) = 10 '3. EXPONENT
+        gCSValues(40, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(40, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(40, 2, 3) = 10 '3. SETTING STEP
         gCSValues(40, 2, 4) = 436 '4. DISCHARGE "Ql"
         gCSValues(40, 2, 5) = 688 '5. DISCHARGE "Q2"
         gCSValues(40, 2, 6) = 923 '6. DISCHARGE "Q3"
@@ -1314,9 +1314,9 @@ Partial Public Class MainForm
         gCSValues(40, 2, 12) = 1992 '12. DISCHARGE "Q9"
         gCSValues(40, 2, 13) = -1
         gCSSize(41) = "3DS-14B"
-        gCSValues(41, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(41, 1, 2) = 100 '2. C VALUE
-        gCSValues(41, 1, 3) = 10 '3. EXPONENT
+        gCSValues(41, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(41, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(41, 1, 3) = 10 '3. SETTING STEP
         gCSValues(41, 1, 4) = 578 '4. DISCHARGE "Ql"
         gCSValues(41, 1, 5) = 885 '5. DISCHARGE "Q2"
         gCSValues(41, 1, 6) = 1173 '6. DISCHARGE "Q3"
@@ -1327,9 +1327,9 @@ Partial Public Class MainForm
         gCSValues(41, 1, 11) = 2399 '11. DISCHARGE "Q8"
         gCSValues(41, 1, 12) = 2566 '12. DISCHARGE "Q9"
         gCSValues(41, 1, 13) = -1
-        gCSValues(41, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(41, 2, 2) = 100 '2. C VALUE
-        gCSValues(41, 2, 3) = 10 '3. EXPONENT
+        gCSValues(41, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(41, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(41, 2, 3) = 10 '3. SETTING STEP
         gCSValues(41, 2, 4) = 594 '4. DISCHARGE "Ql"
         gCSValues(41, 2, 5) = 916 '5. DISCHARGE "Q2"
         gCSValues(41, 2, 6) = 1219 '6. DISCHARGE "Q3"
@@ -1343,9 +1343,9 @@ Partial Public Class MainForm
         ' "3DS-16B" is entry 42, the last index filled in gCSSize and gCSValues. A reader that
         ' walks entries has to stop at 42 or at the first unset label.
         gCSSize(42) = "3DS-16B"
-        gCSValues(42, 1, 1) = 20 '1. PIPE SIZE
-        gCSValues(42, 1, 2) = 100 '2. C VALUE
-        gCSValues(42, 1, 3) = 10 '3. EXPONENT
+        gCSValues(42, 1, 1) = 20 '1. LOWEST SETTING
+        gCSValues(42, 1, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(42, 1, 3) = 10 '3. SETTING STEP
         gCSValues(42, 1, 4) = 614 '4. DISCHARGE "Ql"
         gCSValues(42, 1, 5) = 1021 '5. DISCHARGE "Q2"
         gCSValues(42, 1, 6) = 1422 '6. DISCHARGE "Q3"
@@ -1356,9 +1356,9 @@ Partial Public Class MainForm
         gCSValues(42, 1, 11) = 2974 '11. DISCHARGE "Q8"
         gCSValues(42, 1, 12) = 3283 '12. DISCHARGE "Q9"
         gCSValues(42, 1, 13) = -1
-        gCSValues(42, 2, 1) = 20 '1. PIPE SIZE
-        gCSValues(42, 2, 2) = 100 '2. C VALUE
-        gCSValues(42, 2, 3) = 10 '3. EXPONENT
+        gCSValues(42, 2, 1) = 20 '1. LOWEST SETTING
+        gCSValues(42, 2, 2) = 100 '2. HIGHEST SETTING
+        gCSValues(42, 2, 3) = 10 '3. SETTING STEP
         gCSValues(42, 2, 4) = 619 '4. DISCHARGE "Ql"
         gCSValues(42, 2, 5) = 1036 '5. DISCHARGE "Q2"
         gCSValues(42, 2, 6) = 1445 '6. DISCHARGE "Q3"
