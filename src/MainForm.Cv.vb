@@ -499,7 +499,7 @@ Partial Public Class MainForm
 
 #End Region
 
-#Region "rbPressure_CheckedChanged"
+#Region " Quick Links and Head/Pressure Mode "
     Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         gRunningModule = "Syzer"
         ArrangeApplications()

@@ -2,10 +2,6 @@ Partial Public Class MainForm
 
     Inherits System.Windows.Forms.Form
 
-#Region "Member Variables Section"
-
-#End Region
-
 #Region "Member Function Section"
 
     ''' <summary>

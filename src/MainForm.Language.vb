@@ -1,8 +1,5 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
-
-#End Region
 
     Private Sub ToolStripContainer1_TopToolStripPanel_Click(ByVal sender As Object, ByVal e As System.EventArgs)
 
