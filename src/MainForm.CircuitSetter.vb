@@ -1,9 +1,6 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-
-    'Circuit Setter Variables
-
     Private Sub lblTLTempIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTLTempIn.Click
 
     End Sub

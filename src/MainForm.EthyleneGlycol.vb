@@ -1,8 +1,6 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private gPrintedChars As Integer
-
     ''@summary Updates the valve correction factor based on the various properties and control valve specifications
     ''@param none
     ''@return none

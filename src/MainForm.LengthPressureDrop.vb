@@ -1,9 +1,6 @@
 Partial Public Class MainForm
 	Inherits System.Windows.Forms.Form
 
-	'Global integers to instruct calc program as to which type of valve was selected.
-	'(Helps choose which file offset to use in lookup table)
-
 	Public Sub RunPDCalc()
 
 		If gUpdating Then Exit Sub

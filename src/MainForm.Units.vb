@@ -1,8 +1,5 @@
 Option Explicit On
 Option Strict Off
-Imports System.Data.OleDb
-Imports System.Object
-
 
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form

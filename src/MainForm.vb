@@ -475,6 +475,7 @@ Partial Public Class MainForm
     ''' old image leaves that memory held until finalization.
     ''' </summary>
     Private gmemoryImage As Bitmap
+    Private gPrintedChars As Integer
 
     ''' <summary>
     ''' These temperature flags all start False, so at load no temperature is locked, focused or
