@@ -90,7 +90,7 @@ Partial Public Class MainForm
         '-----------------------
         'gPipeArea() ='Pipe Diameter multiplied by pi (3.14) divided by 4
 
-        'Cu Type L
+        'Steel Pipe
         gPipeArea(1, 1) = 0.00211 '1/2
         gPipeArea(1, 2) = 0.0037 '3/4
         gPipeArea(1, 3) = 0.006 ' 1
@@ -128,7 +128,7 @@ Partial Public Class MainForm
         '1 m = 39.37 in (based on 25.4 mm/in)
 
         '-------------------------------------------------------------------------------------------------------------------------------------
-        'Cu Type L
+        'Steel Pipe
         gPipeDia(1, 1) = 0.0518 '1/2 
         gPipeDia(1, 2) = 0.0687 '3/4
         gPipeDia(1, 3) = 0.0874 ' 1
@@ -159,22 +159,22 @@ Partial Public Class MainForm
         'Multiply SI Units to Obtain English Units
         '1 m2 = 1540 square inches (based on 39.386 in2/m2)
 
-        'Pipe Area only in square meters only for Sch 40 PVC
+        'Pipe Area only for Type L Copper
         'From Meriam Page 10-C-6 - for 1/8" to 24"
-        gPipeArea(2, 1) = 0.0016 ' 1/8 in
-        gPipeArea(2, 2) = 0.0034  '1/4 in
-        gPipeArea(2, 3) = 0.0057 ' 3/8 in
-        gPipeArea(2, 4) = 0.0087 ' 1/2 in
-        gPipeArea(2, 5) = 0.0123 '3/4 in
-        gPipeArea(2, 6) = 0.0213 ' 1 in
-        gPipeArea(2, 7) = 0.033 ' 1-1/4 in
-        gPipeArea(2, 8) = 0.0471 '1-1/2 in
-        gPipeArea(2, 9) = 0.0831 ' 2 in
-        gPipeArea(2, 10) = 0.1296 '2-1/2 in
-        gPipeArea(2, 11) = 0.1863 ' 3 in
-        gPipeArea(2, 12) = 0.3254 '4 in
-        gPipeArea(2, 13) = 0.5054 ' 5 in
-        gPipeArea(2, 14) = 0.7292 '6 in
+        gPipeArea(2, 1) = 0.0016 '1/2 in
+        gPipeArea(2, 2) = 0.0034  '3/4 in
+        gPipeArea(2, 3) = 0.0057 '1 in
+        gPipeArea(2, 4) = 0.0087 '1-1/4 in
+        gPipeArea(2, 5) = 0.0123 '1-1/2 in
+        gPipeArea(2, 6) = 0.0213 '2 in
+        gPipeArea(2, 7) = 0.033 '2-1/2 in
+        gPipeArea(2, 8) = 0.0471 '3 in
+        gPipeArea(2, 9) = 0.0831 '4 in
+        gPipeArea(2, 10) = 0.1296 '5 in
+        gPipeArea(2, 11) = 0.1863 '6 in
+        gPipeArea(2, 12) = 0.3254 '8 in
+        gPipeArea(2, 13) = 0.5054 '10 in
+        gPipeArea(2, 14) = 0.7292 '12 in
 
         '----------------------------------------------------------------------------------------
         'Inside Diameters
@@ -183,21 +183,21 @@ Partial Public Class MainForm
         'Multiply SI Units to Obtain English Units
         '1 m = 39.37 in (based on 25.4 mm/in)
 
-        'Pipe Diameters only for Sch 40 PVC
-        gPipeDia(2, 1) = 0.0452 ' 1/8 in
-        gPipeDia(2, 2) = 0.0653 '1/4 in
-        gPipeDia(2, 3) = 0.0854 ' 3/8 in
-        gPipeDia(2, 4) = 0.105 ' 1/2 in
-        gPipeDia(2, 5) = 0.125 '3/4 in
-        gPipeDia(2, 6) = 0.165 ' 1 in
-        gPipeDia(2, 7) = 0.205 ' 1-1/4 in
-        gPipeDia(2, 8) = 0.245 '1-1/2 in
-        gPipeDia(2, 9) = 0.325 ' 2 in
-        gPipeDia(2, 10) = 0.406 '2-1/2 in
-        gPipeDia(2, 11) = 0.487 ' 3 in
-        gPipeDia(2, 12) = 0.643 '4 in
-        gPipeDia(2, 13) = 0.801 ' 5 in
-        gPipeDia(2, 14) = 0.963 '6 in
+        'Pipe Diameters only for Type L Copper
+        gPipeDia(2, 1) = 0.0452 '1/2 in
+        gPipeDia(2, 2) = 0.0653 '3/4 in
+        gPipeDia(2, 3) = 0.0854 '1 in
+        gPipeDia(2, 4) = 0.105 '1-1/4 in
+        gPipeDia(2, 5) = 0.125 '1-1/2 in
+        gPipeDia(2, 6) = 0.165 '2 in
+        gPipeDia(2, 7) = 0.205 '2-1/2 in
+        gPipeDia(2, 8) = 0.245 '3 in
+        gPipeDia(2, 9) = 0.325 '4 in
+        gPipeDia(2, 10) = 0.406 '5 in
+        gPipeDia(2, 11) = 0.487 '6 in
+        gPipeDia(2, 12) = 0.643 '8 in
+        gPipeDia(2, 13) = 0.801 '10 in
+        gPipeDia(2, 14) = 0.963 '12 in
 
         '==============================================================================================================================
         'From ASHRAE 2001 Fundamentals, p.36.43
@@ -284,6 +284,7 @@ Partial Public Class MainForm
         '----------------------------------------------------------------------------------------
         'K = Pipe Friction Loss Factor (Pdf/100 feet) for given flow (gfm) and pipe diameters (in)
 
+        'Reg 90
         gKValue(1, 1) = 0.81 '0.5"
         gKValue(1, 2) = 0.75 '0.75"
         gKValue(1, 3) = 0.69 '1"
@@ -305,7 +306,7 @@ Partial Public Class MainForm
         gKValue(1, 18) = 0.36 '20"
         gKValue(1, 19) = 0.36 '24"
 
-        'Type M Copper
+        'Long 90
         gKValue(2, 1) = 0.43 '0.5"
         gKValue(2, 2) = 0.4 '0.75"
         gKValue(2, 3) = 0.37 '1"
@@ -326,7 +327,7 @@ Partial Public Class MainForm
         gKValue(2, 18) = 0.19 '20"
         gKValue(2, 19) = 0.19 '24"
 
-        'Type L Copper (Same as Type L Coppper from ASHRAE)
+        'Reg 45
         gKValue(3, 1) = 0.43 '0.5"
         gKValue(3, 2) = 0.4 '0.75"
         gKValue(3, 3) = 0.37 '1"
@@ -347,6 +348,7 @@ Partial Public Class MainForm
         gKValue(3, 18) = 0.19 '20"
         gKValue(3, 19) = 0.19 '24"
 
+        'Tees, Line Flow
         gKValue(4, 1) = 0.54 '0.5"
         gKValue(4, 2) = 0.5 '0.75"
         gKValue(4, 3) = 0.46 '1"
@@ -367,7 +369,7 @@ Partial Public Class MainForm
         gKValue(4, 18) = 0.24 '20"
         gKValue(4, 19) = 0.24 '24"
 
-        'Sched 40 PVC
+        'Tees, Branch Flow
         gKValue(5, 1) = 1.62 '0.5"
         gKValue(5, 2) = 1.5 '0.75"
         gKValue(5, 3) = 1.38 '1"
@@ -388,7 +390,7 @@ Partial Public Class MainForm
         gKValue(5, 18) = 0.72 '20"
         gKValue(5, 19) = 0.72 '24"
 
-        'CPVC
+        'Returns
         gKValue(6, 1) = 1.35 '0.5"
         gKValue(6, 2) = 1.25 '0.75"
         gKValue(6, 3) = 1.15 '1"
@@ -409,7 +411,7 @@ Partial Public Class MainForm
         gKValue(6, 18) = 0.6 '20"
         gKValue(6, 19) = 0.6 '24"
 
-        'Black Iron
+        'Globe Valve, Open
         gKValue(7, 1) = 9.2 '0.5"
         gKValue(7, 2) = 8.5 '0.75"
         gKValue(7, 3) = 7.8 '1"
@@ -430,7 +432,7 @@ Partial Public Class MainForm
         gKValue(7, 18) = 4.1 '20"
         gKValue(7, 19) = 4.1 '24"
 
-        'Steel IPS 
+        'Gate Valve, Open
         gKValue(8, 1) = 0.22 '0.5"
         gKValue(8, 2) = 0.2 '0.75"
         gKValue(8, 3) = 0.18 '1"
@@ -451,7 +453,7 @@ Partial Public Class MainForm
         gKValue(8, 18) = 0.1 '20"
         gKValue(8, 19) = 0.1 '24"
 
-        'PE Polyethylene
+        'Angle Valve, Open
         gKValue(9, 1) = 6.1 '0.5"
         gKValue(9, 2) = 6.1 '0.75"
         gKValue(9, 3) = 4.8 '1"
@@ -472,7 +474,7 @@ Partial Public Class MainForm
         gKValue(9, 18) = 0.1 '20"
         gKValue(9, 19) = 0.1 '24"
 
-        'Fiberglass
+        'Swing Check Valve, Forward Flow
         gKValue(10, 1) = 2.7 '0.5"
         gKValue(10, 2) = 2.5 '0.75"
         gKValue(10, 3) = 2.3 '1"
@@ -493,7 +495,7 @@ Partial Public Class MainForm
         gKValue(10, 18) = 1.2 '20"
         gKValue(10, 19) = 1.2 '24"
 
-        'Cast Iron
+        'Lift Check Valve
         gKValue(11, 1) = 16.2 '0.5"
         gKValue(11, 2) = 15 '0.75"
         gKValue(11, 3) = 13.8 '1"
@@ -514,7 +516,7 @@ Partial Public Class MainForm
         gKValue(11, 18) = 7.2 '20"
         gKValue(11, 19) = 7.2 '24"
 
-        'Duct Iron New
+        'Tilt-Disk Check Valve
         gKValue(12, 1) = 11.3 '0.5"
         gKValue(12, 2) = 10.5 '0.75"
         gKValue(12, 3) = 9.7 '1"
@@ -535,7 +537,7 @@ Partial Public Class MainForm
         gKValue(12, 18) = 5 '20"
         gKValue(12, 19) = 5 '24"
 
-        'Copper Tubing
+        'Flex Flapper Check Valve
         gKValue(13, 1) = 2 '0.5"
         gKValue(13, 2) = 1.9 '0.75"
         gKValue(13, 3) = 1.7 '1"
@@ -556,7 +558,7 @@ Partial Public Class MainForm
         gKValue(13, 18) = 0.9 '20"
         gKValue(13, 19) = 0.9 '24"
 
-        'PE ISO 4427 PN 8
+        'Butterfly Valve, Open
         gKValue(14, 6) = 2.3 '2" 
         gKValue(14, 7) = 2.2 '2.5"
         gKValue(14, 8) = 2.2 '3"
@@ -573,7 +575,7 @@ Partial Public Class MainForm
         gKValue(14, 19) = 0.72 '24"
 
         'CURRENT EXCEL sheet
-        'VENT PVC
+        'Ball Valve
         gKValue(15, 1) = 0.08 '0.5"
         gKValue(15, 2) = 0.08 '0.75"
         gKValue(15, 3) = 0.07 '1"
