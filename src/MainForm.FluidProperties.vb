@@ -267,7 +267,6 @@ Partial Public Class MainForm
     Public Sub UpdateWaterProperties()
         Dim lTempX As Double
         Dim lExponent As Double
-        Dim lDynamicViscosity As Double
 
         ' Degrees Celsius less 8.435. At 60°F this is 7.121, so viscosity is
         ' 100/(2.1482×(7.121+90.16)−120) ≈ 1.12, the value SetTemperateWater fixes.
@@ -280,9 +279,7 @@ Partial Public Class MainForm
 
         gFluidViscosity = 100 / (2.1482 * (lTempX + (8078.4 + lTempX ^ 2) ^ 0.5) - 120)
 
-        lDynamicViscosity = gFluidViscosity / gSpecificGravity
-
-        gKinematicViscosity = lDynamicViscosity / 92903.04  '       centistokes to sqft/s
+        gKinematicViscosity = gFluidViscosity / gSpecificGravity / 92903.04  '       centistokes to sqft/s
 
         gSpecificHeat = (1.656 / 1000000000) * ((gFluidTemperature) ^ 3) - (9.432 / 100000000) * ((gFluidTemperature) ^ 2) - (0.00002379) * (gFluidTemperature) + 1.0015
 
