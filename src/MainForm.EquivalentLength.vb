@@ -279,11 +279,11 @@ Partial Public Class MainForm
         ' variant reads a different row block of gCSValues, offset 19, 11 or 27 from the size
         ' index.
         If InStr(cboxPDPumpTDV.Text, "3DS") > 0 Then
-            tempTEL = tempTEL + DetermineTEL(gCSValues(cboxPipeSize.SelectedIndex + 19, 2, 13), 1)
+            tempTEL = tempTEL + DetermineTEL(gCSValues(cboxPipeSize.SelectedIndex + 19, 2, 13), 5)
         ElseIf InStr(cboxPDPumpTDV.Text, "3D") > 0 Then
-            tempTEL = tempTEL + DetermineTEL(gCSValues(cboxPipeSize.SelectedIndex + 11, 2, 13), 1)
+            tempTEL = tempTEL + DetermineTEL(gCSValues(cboxPipeSize.SelectedIndex + 11, 2, 13), 5)
         ElseIf InStr(cboxPDPumpTDV.Text, "No") = 0 Then
-            tempTEL = tempTEL + DetermineTEL(gCSValues(cboxPipeSize.SelectedIndex + 27, 2, 13), 1)
+            tempTEL = tempTEL + DetermineTEL(gCSValues(cboxPipeSize.SelectedIndex + 27, 2, 13), 5)
         End If
 
         If gPDSDSelected <> "" And InStr(cboxPDPumpSD.Text, "No") = 0 Then
@@ -292,7 +292,7 @@ Partial Public Class MainForm
             For ns = 6 To 13                    'For each Component in the Suction Diffuser Chart (6 to 13)
                 For i = 1 To 3                  'For each SUB Component in the Suction Diffuser Chart (1 to a/b/c)
                     If gPDSDSelected = gSDSize(ns, i) Then
-                        tempTEL = tempTEL + DetermineTEL(gSDValues(ns, i), 1)
+                        tempTEL = tempTEL + DetermineTEL(gSDValues(ns, i), 5)
                     End If
                 Next i
             Next ns
@@ -486,8 +486,8 @@ Partial Public Class MainForm
             ' formula as ConvertKvalue_TEL.
             DetermineTEL = InpValue * (gPipeVelocity * gPipeVelocity / 64.4)
             DetermineTEL = DetermineTEL / (gFriction / 100)
-        ElseIf InpUnit = 1 Then 'kv 
-            If rbMetricUnits.Checked = True Then InpValue = ConvertCv_Kv(InpValue, False, False)
+        ElseIf InpUnit = 1 Or InpUnit = 5 Then 'kv, or 5: a Cv from the valve tables in any units
+            If rbMetricUnits.Checked = True And InpUnit = 1 Then InpValue = ConvertCv_Kv(InpValue, False, False)
             ' Cv gives the pressure drop as (Q/Cv)^2 psi with Q in gpm. Example: 100 gpm through
             ' Cv 50 is 4 psi. gFlowRate is kept in gpm, so a metric kv is converted to Cv first.
             DetermineTEL = gFlowRate ^ 2 / InpValue ^ 2

@@ -36,7 +36,7 @@ Public Class LengthPressureDropTests
     End Sub
 
     <Fact>
-    Public Sub FittingTables_FortyFiveMatchesLongRadiusAtThreeInch_EachEightInchDiffuserAddsItsOwn()
+    Public Sub FittingTables_FortyFiveMatchesLongRadiusAtThreeInch_EachEightInchDiffuserAddsItsOwn_DiffuserAndValveAddTheSameLengthInMetric()
         OpenWithPipe(7, "100")
         Form.checkLenTELHelp.Checked = True
         Type(Form.txtPDRun, "100")
@@ -55,6 +55,14 @@ Public Class LengthPressureDropTests
         Dim eightBySix = Num(Form.txtPDLength)
         Form.cboxPDPumpSD.SelectedIndex = 2
         Assert.True(Num(Form.txtPDLength) < eightBySix)
+        Form.cboxPDPumpTDV.SelectedIndex = 1
+        Dim withValve = Num(Form.txtPDLength)
+        Form.rbMetricUnits.PerformClick()
+        Application.DoEvents()
+        ' The switch only converts the shown length; picking the valve again works it out in metric.
+        Form.cboxPDPumpTDV.SelectedIndex = 0
+        Form.cboxPDPumpTDV.SelectedIndex = 1
+        Assert.Equal(withValve * 0.3048, Num(Form.txtPDLength), 2)
     End Sub
 
     <Fact>
